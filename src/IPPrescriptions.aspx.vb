@@ -12,4 +12,10 @@ Imports System.Data.DataTableExtensions
 
 Partial Class EMR_IPPrescriptions
     Inherits System.Web.UI.Page
+
+    Protected Sub ddlDosgDescription_OnSelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Protected Sub chkTaperedFreq_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
 End Class

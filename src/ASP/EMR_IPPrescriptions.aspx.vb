@@ -42,7 +42,7 @@ Partial Class emr_ipprescriptions_aspx
     Private Function __BuildControl__control454() As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As New System.Web.UI.HtmlControls.HtmlInputHidden
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ' The same ID is reused in every row. Each RepeaterItem is a naming container, so the
         ' rendered client id carries the item's prefix, and server lookups by ID must go through
         ' the item, not the page.
@@ -70,7 +70,7 @@ Partial Class emr_ipprescriptions_aspx
     Private Function __BuildControl__control455() As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As New System.Web.UI.HtmlControls.HtmlInputHidden
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hdnPrevEndDate"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control455
 
@@ -93,7 +93,7 @@ Partial Class emr_ipprescriptions_aspx
     Private Function __BuildControl__control456() As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As New System.Web.UI.HtmlControls.HtmlInputHidden
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hidRemoveReason"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control456
 
@@ -117,7 +117,7 @@ Partial Class emr_ipprescriptions_aspx
     Private Function __BuildControl__control457() As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As New System.Web.UI.HtmlControls.HtmlInputHidden
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hidPrevVsnOrder"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control457
 
@@ -141,7 +141,7 @@ Partial Class emr_ipprescriptions_aspx
     Private Function __BuildControl__control458() As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As New System.Web.UI.HtmlControls.HtmlInputHidden
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hidPrescMod"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control458
 
@@ -164,7 +164,7 @@ Partial Class emr_ipprescriptions_aspx
     Private Function __BuildControl__control459() As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As New System.Web.UI.HtmlControls.HtmlInputHidden
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hidPrevPrecOpnKey"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control459
 
@@ -192,7 +192,7 @@ Partial Class emr_ipprescriptions_aspx
         __ctrl.NoWrap = True
         __ctrl.Align = "right"
         __ctrl.ID = "tdprevqty"
-        __ctrl.SetAttribute("class", "clsContinuePresc")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "clsContinuePresc")
 
         ' Children render in the order they are added here, and the cell's Controls collection
         ' keeps that order. Anything reading children by index depends on this sequence.
@@ -343,7 +343,7 @@ Partial Class emr_ipprescriptions_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ' This field holds the Status column, which is a separate column from IMC_STATUS stored
         ' earlier in the row.
         __ctrl.ID = "hidPrevStatus"
@@ -386,11 +386,11 @@ Partial Class emr_ipprescriptions_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetAttribute("type", "checkbox")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
         __ctrl.ID = "chkSelect"
         ' The class "repeat" is the only mark that sets this checkbox apart in markup; its client
         ' id changes per row.
-        __ctrl.SetAttribute("class", "repeat")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "repeat")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control464
 
         Return __ctrl
@@ -487,7 +487,7 @@ Partial Class emr_ipprescriptions_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hidPrescriptionPrevMode"
         ' This is the value on first render. On postback the value the browser posts replaces it,
         ' so changes made by script survive the round trip.
@@ -503,7 +503,7 @@ Partial Class emr_ipprescriptions_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hidRepeatIndex"
         ' Holds a number as text, starting at "0". Readers need to parse it and must be ready for
         ' whatever the browser posts back.
@@ -519,7 +519,7 @@ Partial Class emr_ipprescriptions_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hidbtnClientId"
         ' Starts empty; code reading it must treat "" as no value having been set.
         __ctrl.Value = ""
@@ -534,7 +534,7 @@ Partial Class emr_ipprescriptions_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetAttribute("type", "hidden")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hdnpostOpMed"
         ' Starts empty like hidbtnClientId; only what the browser posts back changes it on a
         ' postback.

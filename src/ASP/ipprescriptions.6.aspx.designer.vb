@@ -31,7 +31,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidDoCode"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control161)
@@ -65,7 +65,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hdnItemEdited"
 
@@ -83,7 +83,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidDrslno"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control163)
@@ -117,7 +117,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidActMedRptReason"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control164)
@@ -151,7 +151,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidBillQty"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control165)
@@ -185,7 +185,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidScheme"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control166)
@@ -219,7 +219,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hdnPrescDr"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control167)
@@ -255,9 +255,9 @@ Partial Public Class emr_ipprescriptions_aspx
         ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl.TemplateControl = Me
         ctrl.NoWrap = True
-        ctrl.SetAttribute("style", "text-align: right;")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align: right;")
         ctrl.ID = "tdItemtotalqty"
-        ctrl.SetAttribute("class", "clsContinuePresc")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "clsContinuePresc")
 
         Dim __ctrl As System.Web.UI.IParserAccessor
 
@@ -644,7 +644,7 @@ Partial Public Class emr_ipprescriptions_aspx
         ctrl.TemplateControl = Me
         ctrl.NoWrap = True
         ctrl.ID = "tdItemFavourites"
-        ctrl.SetAttribute("class", "lblstatusClass ClsStatus")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "lblstatusClass ClsStatus")
 
         Dim __ctrl As System.Web.UI.IParserAccessor
 
@@ -672,7 +672,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputCheckBox
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputCheckBox
-        ctrl.SetAttribute("type", "checkbox")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         ctrl.ID = "chkMark"
         ctrl.Disabled = True
@@ -710,7 +710,7 @@ Partial Public Class emr_ipprescriptions_aspx
         ctrl.TemplateControl = Me
         ctrl.NoWrap = True
         ctrl.ID = "tdItemMark"
-        ctrl.SetAttribute("class", "ClsStatus")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "ClsStatus")
 
         Dim __ctrl As System.Web.UI.IParserAccessor
 
@@ -738,7 +738,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputCheckBox
 
         ctrl = New System.Web.UI.HtmlControls.HtmlInputCheckBox
-        ctrl.SetAttribute("type", "checkbox")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         ctrl.ID = "chkonetime"
         ctrl.Disabled = True
