@@ -132,8 +132,17 @@ Partial Class EMR_IPPrescriptions
         Next
     End Sub
 
-    Private Shared Function Selects(ByVal parent As Control) As IEnumerable(Of HtmlSelect)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is HtmlSelect, {CType(c, HtmlSelect)}, Selects(c)))
+    ' The selects of a row; nested lists are left alone, as looking into them would build them before their state is loaded.
+    Private Shared Function Selects(ByVal parent As Control) As List(Of HtmlSelect)
+        Dim found As New List(Of HtmlSelect)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is HtmlSelect Then
+                found.Add(CType(child, HtmlSelect))
+            ElseIf Not TypeOf child Is Repeater Then
+                found.AddRange(Selects(child))
+            End If
+        Next
+        Return found
     End Function
 
     ' Each row of the current prescription gets its own frequency times (by its ItemCode) and its status.
@@ -151,9 +160,126 @@ Partial Class EMR_IPPrescriptions
         CType(e.Item.FindControl("lblPrevStatus"), Label).Text = StatusText(e.Item.DataItem("Status"))
     End Sub
 
+    ' Says why a command did nothing, in an alert when the page shows.
+    Private Sub ShowMessage(ByVal text As String)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "message", "alert(" & New JavaScriptSerializer().Serialize(text) & ");", True)
+    End Sub
+
+    ' The value of an input or select of a row or footer.
+    Private Shared Function Field(ByVal item As Control, ByVal id As String) As String
+        Dim ctrl = item.FindControl(id)
+        If TypeOf ctrl Is HtmlSelect Then Return CType(ctrl, HtmlSelect).Value
+        Return CType(ctrl, HtmlInputControl).Value.Trim()
+    End Function
+
+    Private Function ItemRow(ByVal itemSlno As Object) As DataRow
+        Return Rows("ItemSelection").FirstOrDefault(Function(r) r("ItemSlno").ToString() = itemSlno.ToString())
+    End Function
+
+    ' The columns of a new row and the footer fields they are taken from.
+    Private Shared ReadOnly FooterFields As String(,) = {
+        {"GenericName", "txtGeneric"}, {"GenericCode", "txtFootGenericCode"}, {"MedicineName", "txtMedicine"}, {"ItemCode", "txtFootItemCode"},
+        {"Catagory", "hidFootCatagory"}, {"IsConsumable", "hidFootIsconsumable"}, {"catgalias", "hidFootCategoryAlias"},
+        {"Strength", "txtStrength"}, {"Dosage", "txtDosage"}, {"UOM", "txtUOM"}, {"UOMCODE", "hidFootUOMCode"},
+        {"Frequency", "txtFrequency"}, {"FrequencyCode", "txtFootFrequencyCode"}, {"FM_CODE", "hidFootFMCode"},
+        {"AutoTimeChange", "hidFootAutoTime"}, {"changeqty", "hidFootChangeqty"}, {"Route", "txtRoute"}, {"RouteCode", "txtFootRouteCode"},
+        {"Time", "txtTime"}, {"Remarks", "txtRemarks"}, {"RMCode", "hidFootRemarkCode"}, {"Period", "txtDays"}, {"PeriodType", "cmbPeriod"},
+        {"PrescType", "cmbFooterType"}, {"Total_Qty", "txtQty"}, {"Status", "cmbStatus"}, {"Mrp", "hidFootMrp"},
+        {"ControlledDrug", "hidControlledDrug"}, {"DayNo", "hdnFooterDayNo"}}
+
+    ' The footer's entry becomes a new unsaved row of the current prescription.
+    Private Sub AddItem(ByVal footer As RepeaterItem)
+        If Field(footer, "txtMedicine") = "" Then
+            ShowMessage("Select a medicine before adding the row.")
+            Return
+        End If
+        Dim items = Data.Tables("ItemSelection")
+        Dim row = items.NewRow()
+        For i = 0 To FooterFields.GetUpperBound(0)
+            If Field(footer, FooterFields(i, 1)) <> "" Then row(FooterFields(i, 0)) = Field(footer, FooterFields(i, 1))
+        Next
+        Dim period = CType(footer.FindControl("cmbPeriod"), HtmlSelect)
+        row("PeriodTypeDesc") = period.Items(period.SelectedIndex).Text
+        If CType(footer.FindControl("chkExtMed"), HtmlInputCheckBox).Checked Then
+            row("ExternalMedicine") = "Y"
+            row("ExternalMedicineCode") = row("ItemCode")
+        End If
+        row("Favourite") = If(Field(footer, "hidFootFavourite") = "Y", "Y", "N")
+        row("Scheme") = If(Field(footer, "hidFootScheme") = "Y", "Y", "N")
+        row("SendRequest") = CType(footer.FindControl("chkfootMark"), HtmlInputCheckBox).Checked
+        row("OnceOnly") = CType(footer.FindControl("chkfootonceonly"), HtmlInputCheckBox).Checked
+        Dim numbers = Rows("ItemSelection").Select(Function(r) CInt(r("ItemSlno"))).DefaultIfEmpty(0)
+        row("Pt_no") = PtNo
+        row("IpNo") = IpNo
+        row("ItemSlno") = numbers.Max() + 1
+        row("Slno") = row("ItemSlno")
+        row("SerialNo") = row("ItemSlno")
+        row("DoCode") = Request.QueryString("DoCode")
+        row("doctorname") = Data.Tables("Doctor").AsEnumerable().Where(Function(r) r("DoCode").ToString() = row("DoCode").ToString()).Select(Function(r) r("DoctorName")).FirstOrDefault()
+        row("opnkey") = hdnOpnKey.Value
+        row("PrescDate") = DateTime.Today.ToString("dd/MM/yyyy")
+        row("PrescStartDate") = row("PrescDate")
+        items.Rows.Add(row)
+    End Sub
+
+    ' The commands of the current prescription's rows and footer.
+    Private Sub rptItemSelection_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles rptItemSelection.ItemCommand
+        Dim row As DataRow = ItemRow(e.CommandArgument)
+        Select Case e.CommandName
+            Case "AddRemoveFavourite"
+                Dim parts = e.CommandArgument.ToString().Split(";"c)
+                For Each item In Rows("ItemSelection").Where(Function(r) r("ItemCode").ToString() = parts(0))
+                    item("Favourite") = If(parts(1) = "Y", "N", "Y")
+                Next
+            Case "EditRow", "ItemEdit"
+                hdnItemEdited.Value = e.CommandArgument.ToString()
+                hdnItemindex.Value = e.Item.ItemIndex.ToString()
+                CType(e.Item.FindControl("hdnItemEdited"), HtmlInputHidden).Value = "Y"
+                Return
+            Case "StopMedicine", "StopNewRow", "StopItem"
+                row("Status") = 1
+                row("PrescEnddate") = DateTime.Today.ToString("dd/MM/yyyy")
+                Dim reason = If(hdnDisconReason.Value <> "", hdnDisconReason.Value, txtDiscontReason.Value)
+                If reason <> "" Then row("RemoveReason") = reason
+                hdnDisconReason.Value = ""
+                txtDiscontReason.Value = ""
+            Case "DeleteRow"
+                Dim itemCode = row("ItemCode").ToString()
+                row.Table.Rows.Remove(row)
+                If Not Rows("ItemSelection").Any(Function(r) r("ItemCode").ToString() = itemCode) Then
+                    For Each table In {"SavedFreq", "SavedMultiFreq"}
+                        For Each freq In Rows(table).Where(Function(r) r("ItemCode").ToString() = itemCode).ToList()
+                            freq.Table.Rows.Remove(freq)
+                        Next
+                    Next
+                End If
+            Case "btnItemFrequency"
+                CType(e.Item.FindControl("divItemfreq"), HtmlGenericControl).Style("display") = "block"
+                Return
+            Case "AddRow"
+                AddItem(e.Item)
+            Case "AddMultipleFreq"
+                Bind(rptDosageSetting, "DosageSetting", Rows("DosageSetting").Where(Function(r) r("ItemCode").ToString() = Field(e.Item, "txtFootItemCode")))
+                divDosageSetting.Style("display") = "block"
+                Return
+            Case "btnFrequency"
+                hidFreqFMcode.Value = Field(e.Item, "txtFootFrequencyCode")
+                Bind(rptChildTime, "ChildTime", Rows("ChildTime").Where(Function(r) r("FreqCode").ToString() = hidFreqFMcode.Value))
+                Return
+        End Select
+        SaveData()
+        BindItems()
+    End Sub
+
     Protected Sub ddlDosgDescription_OnSelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
+    ' The tapered-dose panel opens for the footer's entry while the box is ticked.
     Protected Sub chkTaperedFreq_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim box = CType(sender, CheckBox)
+        If box.Checked Then
+            Bind(rptTaperedFreq, "TaperedFreq", Rows("TaperedFreq").Where(Function(r) r("ItemCode").ToString() = Field(box.NamingContainer, "txtFootItemCode")))
+        End If
+        divTaperedFrequency.Style("display") = If(box.Checked, "block", "none")
     End Sub
 End Class

@@ -68,7 +68,8 @@ Public Class Site
     End Function
 
     Public Function Post(ByVal url As String, ByVal fields As List(Of KeyValuePair(Of String, String))) As WebPage
-        Return New WebPage(Me, url, Client.PostAsync(url, New FormUrlEncodedContent(fields)).Result)
+        Dim body = String.Join("&", fields.Select(Function(f) WebUtility.UrlEncode(f.Key) & "=" & WebUtility.UrlEncode(f.Value)))
+        Return New WebPage(Me, url, Client.PostAsync(url, New StringContent(body, Text.Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
