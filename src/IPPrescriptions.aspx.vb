@@ -169,6 +169,7 @@ Partial Class EMR_IPPrescriptions
     Private Shared Function Field(ByVal item As Control, ByVal id As String) As String
         Dim ctrl = item.FindControl(id)
         If TypeOf ctrl Is HtmlSelect Then Return CType(ctrl, HtmlSelect).Value
+        If TypeOf ctrl Is TextBox Then Return CType(ctrl, TextBox).Text.Trim()
         Return CType(ctrl, HtmlInputControl).Value.Trim()
     End Function
 
@@ -259,27 +260,162 @@ Partial Class EMR_IPPrescriptions
             Case "AddRow"
                 AddItem(e.Item)
             Case "AddMultipleFreq"
-                Bind(rptDosageSetting, "DosageSetting", Rows("DosageSetting").Where(Function(r) r("ItemCode").ToString() = Field(e.Item, "txtFootItemCode")))
+                BindDosageSettings(Field(e.Item, "txtFootItemCode"))
                 divDosageSetting.Style("display") = "block"
                 Return
             Case "btnFrequency"
-                hidFreqFMcode.Value = Field(e.Item, "txtFootFrequencyCode")
-                Bind(rptChildTime, "ChildTime", Rows("ChildTime").Where(Function(r) r("FreqCode").ToString() = hidFreqFMcode.Value))
+                ShowTimes(Field(e.Item, "txtFootFrequencyCode"))
                 Return
         End Select
         SaveData()
         BindItems()
     End Sub
 
+    ' A field of the entry in the current prescription's footer.
+    Private Function EntryField(ByVal id As String) As String
+        Return Field(rptItemSelection.Controls(rptItemSelection.Controls.Count - 1), id)
+    End Function
+
+    Private Sub ShowTimes(ByVal freqCode As String)
+        hidFreqFMcode.Value = freqCode
+        Bind(rptChildTime, "ChildTime", Rows("ChildTime").Where(Function(r) r("FreqCode").ToString() = freqCode))
+    End Sub
+
+    Private Sub BindTapered(ByVal itemCode As String)
+        Bind(rptTaperedFreq, "TaperedFreq", Rows("TaperedFreq").Where(Function(r) r("ItemCode").ToString() = itemCode))
+    End Sub
+
+    Private Sub BindDosageSettings(ByVal itemCode As String)
+        Bind(rptDosageSetting, "DosageSetting", Rows("DosageSetting").Where(Function(r) r("ItemCode").ToString() = itemCode))
+    End Sub
+
+    ' The tapered dose steps: the times of a step's frequency, removing a step, adding the footer's step.
+    Private Sub rptTaperedFreq_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles rptTaperedFreq.ItemCommand
+        Select Case e.CommandName
+            Case "btnFrequency"
+                ShowTimes(e.CommandArgument.ToString().Split(";"c)(0))
+            Case "DeleteRow"
+                Dim tapered = Rows("TaperedFreq").First(Function(r) r("ItemSlno").ToString() = e.CommandArgument.ToString())
+                Dim itemCode = tapered("ItemCode").ToString()
+                tapered.Table.Rows.Remove(tapered)
+                SaveData()
+                BindTapered(itemCode)
+            Case "btnAddDosage"
+                If Field(e.Item, "txtFooterDose") = "" Then
+                    ShowMessage("Enter the dose before adding the step.")
+                    Return
+                End If
+                Dim itemCode = EntryField("txtFootItemCode")
+                Dim row = Data.Tables("TaperedFreq").NewRow()
+                row("Pt_no") = PtNo
+                row("IpNo") = IpNo
+                row("ItemSlno") = Rows("TaperedFreq").Select(Function(r) CInt(r("ItemSlno"))).DefaultIfEmpty(0).Max() + 1
+                row("ItemCode") = itemCode
+                row("Vsn_Order") = Rows("TaperedFreq").Count(Function(r) r("ItemCode").ToString() = itemCode) + 1
+                row("Dose") = Field(e.Item, "txtFooterDose")
+                row("FreqCode") = Field(e.Item, "hidFooterfreqcode")
+                row("MutiDosage") = row("FreqCode")
+                row("MutiDosageDesc") = Field(e.Item, "txtFooterMultiDosage")
+                row("Period") = Field(e.Item, "txtFooterDosagedays")
+                Dim period = CType(e.Item.FindControl("cmbPeriod"), HtmlSelect)
+                row("PeriodType") = period.Value
+                row("PeriodTypeDesc") = period.Items(period.SelectedIndex).Text
+                Data.Tables("TaperedFreq").Rows.Add(row)
+                SaveData()
+                BindTapered(itemCode)
+        End Select
+    End Sub
+
+    ' Takes the times typed in a time list into its table, and tells whether every time is given.
+    Private Function TakeTimes(ByVal list As Repeater, ByVal table As String) As Boolean
+        For Each item As RepeaterItem In list.Items
+            Dim row = Rows(table).FirstOrDefault(Function(r) r("ItemCode").ToString() = Field(item, "hdnItemCode") AndAlso r("FreqId").ToString() = Field(item, "hdnFreqId"))
+            If row IsNot Nothing Then row("FreqTime") = Field(item, "txtFreqTime")
+        Next
+        Return list.Items.Cast(Of RepeaterItem)().All(Function(item) Field(item, "txtFreqTime") <> "")
+    End Function
+
+    ' A new time slot after the last of a time list, for its item and frequency.
+    Private Function AddTimeSlot(ByVal list As Repeater, ByVal table As String) As DataRow
+        Dim last = list.Items.Cast(Of RepeaterItem)().LastOrDefault()
+        Dim row = Data.Tables(table).NewRow()
+        row("Pt_no") = PtNo
+        row("IpNo") = IpNo
+        row("ItemCode") = If(last Is Nothing, EntryField("txtFootItemCode"), Field(last, "hdnItemCode"))
+        row("FreqCode") = If(last Is Nothing, hidFreqFMcode.Value, Field(last, "hdnFreqCode"))
+        row("FreqName") = If(last Is Nothing, "", Field(last, "hdnFreqName"))
+        row("FreqId") = list.Items.Cast(Of RepeaterItem)().Select(Function(item) CInt(Val(Field(item, "hdnFreqId")))).DefaultIfEmpty(0).Max() + 1
+        row("FreqTime") = ""
+        Data.Tables(table).Rows.Add(row)
+        Return row
+    End Function
+
+    Private Sub rptChildTime_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles rptChildTime.ItemCommand
+        If e.CommandName <> "btnAddTime" Then Return
+        If Not TakeTimes(rptChildTime, "ChildTime") Then
+            ShowMessage("Enter every time before adding another.")
+            Return
+        End If
+        ShowTimes(AddTimeSlot(rptChildTime, "ChildTime")("FreqCode").ToString())
+        SaveData()
+    End Sub
+
+    Private Sub rptDosageSetting_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles rptDosageSetting.ItemCommand
+        If e.CommandName <> "btnAddDosage" Then Return
+        If Not TakeTimes(rptDosageSetting, "DosageSetting") Then
+            ShowMessage("Enter every time before adding another.")
+            Return
+        End If
+        Dim row = AddTimeSlot(rptDosageSetting, "DosageSetting")
+        If txtDosageDesc.Value.Trim() <> "" Then row("FreqName") = txtDosageDesc.Value.Trim()
+        row("MultiFreq") = "Y"
+        row("EditReq") = True
+        SaveData()
+        BindDosageSettings(row("ItemCode").ToString())
+    End Sub
+
+    ' The time table: its footer's time becomes a new row.
+    Private Sub Rptr_TimeTable_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles Rptr_TimeTable.ItemCommand
+        If e.CommandName <> "AddRow" Then Return
+        If Field(e.Item, "txt_FooterFreqTime") = "" Then
+            ShowMessage("Enter the time before adding the row.")
+            Return
+        End If
+        Dim first = Rptr_TimeTable.Items.Cast(Of RepeaterItem)().FirstOrDefault()
+        Dim row = Data.Tables("TimeTable").NewRow()
+        row("Pt_no") = PtNo
+        row("IpNo") = IpNo
+        row("ItemCode") = If(first Is Nothing, EntryField("txtFootItemCode"), Field(first, "hdnItemCode"))
+        row("FreqTime") = Field(e.Item, "txt_FooterFreqTime")
+        Data.Tables("TimeTable").Rows.Add(row)
+        SaveData()
+        Bind(Rptr_TimeTable, "TimeTable", Rows("TimeTable"))
+    End Sub
+
+    ' The dosage descriptions the data holds, offered in each dosage setting's list with its own selected.
+    Private Sub rptDosageSetting_ItemDataBound(ByVal sender As Object, ByVal e As RepeaterItemEventArgs) Handles rptDosageSetting.ItemDataBound
+        If e.Item.DataItem Is Nothing Then Return
+        Dim list = CType(e.Item.FindControl("ddlDosgDescription"), DropDownList)
+        For Each name In Data.Tables("DosageSetting").AsEnumerable().Select(Function(r) r("FreqName").ToString()).Where(Function(d) d <> "").Distinct()
+            list.Items.Add(name)
+        Next
+        list.SelectedValue = e.Item.DataItem("FreqName").ToString()
+    End Sub
+
+    ' Choosing another description applies it to the row of that list.
     Protected Sub ddlDosgDescription_OnSelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim list = CType(sender, DropDownList)
+        Dim item = list.NamingContainer
+        Dim row = Rows("DosageSetting").First(Function(r) r("ItemCode").ToString() = Field(item, "hdnItemCode") AndAlso r("FreqId").ToString() = Field(item, "hdnFreqId"))
+        row("FreqName") = list.SelectedValue
+        SaveData()
+        BindDosageSettings(row("ItemCode").ToString())
     End Sub
 
     ' The tapered-dose panel opens for the footer's entry while the box is ticked.
     Protected Sub chkTaperedFreq_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
         Dim box = CType(sender, CheckBox)
-        If box.Checked Then
-            Bind(rptTaperedFreq, "TaperedFreq", Rows("TaperedFreq").Where(Function(r) r("ItemCode").ToString() = Field(box.NamingContainer, "txtFootItemCode")))
-        End If
+        If box.Checked Then BindTapered(Field(box.NamingContainer, "txtFootItemCode"))
         divTaperedFrequency.Style("display") = If(box.Checked, "block", "none")
     End Sub
 End Class
