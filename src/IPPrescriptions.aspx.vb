@@ -335,8 +335,12 @@ Partial Class EMR_IPPrescriptions
         Return list.Items.Cast(Of RepeaterItem)().All(Function(item) Field(item, "txtFreqTime") <> "")
     End Function
 
-    ' A new time slot after the last of a time list, for its item and frequency.
+    ' A new time slot after the last of a time list, for its item and frequency, once every time is given.
     Private Function AddTimeSlot(ByVal list As Repeater, ByVal table As String) As DataRow
+        If Not TakeTimes(list, table) Then
+            ShowMessage("Enter every time before adding another.")
+            Return Nothing
+        End If
         Dim last = list.Items.Cast(Of RepeaterItem)().LastOrDefault()
         Dim row = Data.Tables(table).NewRow()
         row("Pt_no") = PtNo
@@ -352,21 +356,16 @@ Partial Class EMR_IPPrescriptions
 
     Private Sub rptChildTime_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles rptChildTime.ItemCommand
         If e.CommandName <> "btnAddTime" Then Return
-        If Not TakeTimes(rptChildTime, "ChildTime") Then
-            ShowMessage("Enter every time before adding another.")
-            Return
-        End If
-        ShowTimes(AddTimeSlot(rptChildTime, "ChildTime")("FreqCode").ToString())
+        Dim row = AddTimeSlot(rptChildTime, "ChildTime")
+        If row Is Nothing Then Return
         SaveData()
+        ShowTimes(row("FreqCode").ToString())
     End Sub
 
     Private Sub rptDosageSetting_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles rptDosageSetting.ItemCommand
         If e.CommandName <> "btnAddDosage" Then Return
-        If Not TakeTimes(rptDosageSetting, "DosageSetting") Then
-            ShowMessage("Enter every time before adding another.")
-            Return
-        End If
         Dim row = AddTimeSlot(rptDosageSetting, "DosageSetting")
+        If row Is Nothing Then Return
         If txtDosageDesc.Value.Trim() <> "" Then row("FreqName") = txtDosageDesc.Value.Trim()
         row("MultiFreq") = "Y"
         row("EditReq") = True
