@@ -194,8 +194,7 @@ Partial Class EMR_IPPrescriptions
             ShowMessage("Select a medicine before adding the row.")
             Return
         End If
-        Dim items = Data.Tables("ItemSelection")
-        Dim row = items.NewRow()
+        Dim row = NewItemRow()
         For i = 0 To FooterFields.GetUpperBound(0)
             If Field(footer, FooterFields(i, 1)) <> "" Then row(FooterFields(i, 0)) = Field(footer, FooterFields(i, 1))
         Next
@@ -209,19 +208,28 @@ Partial Class EMR_IPPrescriptions
         row("Scheme") = If(Field(footer, "hidFootScheme") = "Y", "Y", "N")
         row("SendRequest") = CType(footer.FindControl("chkfootMark"), HtmlInputCheckBox).Checked
         row("OnceOnly") = CType(footer.FindControl("chkfootonceonly"), HtmlInputCheckBox).Checked
-        Dim numbers = Rows("ItemSelection").Select(Function(r) CInt(r("ItemSlno"))).DefaultIfEmpty(0)
+        row.Table.Rows.Add(row)
+    End Sub
+
+    Private Function DoctorName() As String
+        Return Data.Tables("Doctor").AsEnumerable().Where(Function(r) r("DoCode").ToString() = Request.QueryString("DoCode")).Select(Function(r) r("DoctorName").ToString()).FirstOrDefault()
+    End Function
+
+    ' A new unsaved row of the current prescription, by the doctor of the query, not yet added.
+    Private Function NewItemRow() As DataRow
+        Dim row = Data.Tables("ItemSelection").NewRow()
         row("Pt_no") = PtNo
         row("IpNo") = IpNo
-        row("ItemSlno") = numbers.Max() + 1
+        row("ItemSlno") = Rows("ItemSelection").Select(Function(r) CInt(r("ItemSlno"))).DefaultIfEmpty(0).Max() + 1
         row("Slno") = row("ItemSlno")
         row("SerialNo") = row("ItemSlno")
         row("DoCode") = Request.QueryString("DoCode")
-        row("doctorname") = Data.Tables("Doctor").AsEnumerable().Where(Function(r) r("DoCode").ToString() = row("DoCode").ToString()).Select(Function(r) r("DoctorName")).FirstOrDefault()
+        row("doctorname") = DoctorName()
         row("opnkey") = hdnOpnKey.Value
         row("PrescDate") = DateTime.Today.ToString("dd/MM/yyyy")
         row("PrescStartDate") = row("PrescDate")
-        items.Rows.Add(row)
-    End Sub
+        Return row
+    End Function
 
     ' The commands of the current prescription's rows and footer.
     Private Sub rptItemSelection_ItemCommand(ByVal source As Object, ByVal e As RepeaterCommandEventArgs) Handles rptItemSelection.ItemCommand
@@ -269,6 +277,97 @@ Partial Class EMR_IPPrescriptions
         End Select
         SaveData()
         BindItems()
+    End Sub
+
+    ' The inputs of the current prescription's rows and the columns they edit.
+    Private Shared ReadOnly RowInputs As String(,) = {
+        {"Strength", "txtItemStrength"}, {"Dosage", "txtItemDosage"}, {"UOM", "txtItemUOM"}, {"Frequency", "txtItemFrequency"},
+        {"Route", "txtItemRoute"}, {"Time", "txtItemTime"}, {"Remarks", "txtItemRemarks"}, {"Period", "txtItemPeriod"}, {"Total_Qty", "txtItemTotalQty"}}
+
+    ' Saves the current prescription: the rows take their edited values and the unsaved rows become saved.
+    Private Sub btSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btSave.Click
+        Dim changed = 0
+        For Each item As RepeaterItem In rptItemSelection.Items
+            Dim row = ItemRow(Field(item, "hidItemSlno"))
+            For i = 0 To RowInputs.GetUpperBound(0)
+                ' The frequency box shows the multi-dosage where the row has no frequency.
+                Dim column = If(RowInputs(i, 0) = "Frequency" AndAlso IsDBNull(row("Frequency")), "Multidosage", RowInputs(i, 0))
+                If Field(item, RowInputs(i, 1)) <> row(column).ToString() Then
+                    row(column) = Field(item, RowInputs(i, 1))
+                    changed += 1
+                End If
+            Next
+        Next
+        Dim unsaved = Rows("ItemSelection").Where(Function(r) r("Saved") = 0).ToList()
+        If changed + unsaved.Count = 0 Then
+            ShowMessage("There is nothing to save.")
+            Return
+        End If
+        For Each row In unsaved
+            row("Saved") = 1
+        Next
+        SaveData()
+        BindItems()
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "saved", "document.getElementById('divSaveMessage').style.display = 'block';", True)
+    End Sub
+
+    ' Opens the preview with the patient's details, the prescription's medicines and its advice.
+    Private Sub btPreview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPreview.Click
+        Dim patient = Rows("Patient").FirstOrDefault()
+        If patient IsNot Nothing Then
+            lblPreviewPatNo.InnerText = PtNo
+            lblPreviewPatName.InnerText = patient("PatientName").ToString()
+            lblPreviewAddress.InnerText = patient("Address").ToString()
+            lblGenderAge.InnerText = patient("Gender").ToString() & " / " & patient("Age").ToString()
+            lblPreviewAdmitDate.InnerText = patient("AdmitDate").ToString()
+            lblPreviewMobile.InnerText = patient("Mobile").ToString()
+            lblPreviewHome.InnerText = patient("Home").ToString()
+            lblPreviewEmail.InnerText = patient("Email").ToString()
+        End If
+        lblDocName.InnerText = DoctorName()
+        Dim medicines As New Text.StringBuilder("<table>")
+        For Each row In Rows("ItemSelection")
+            medicines.Append("<tr>")
+            For Each column In {"MedicineName", "Strength", "Dosage", "UOM", If(IsDBNull(row("Frequency")), "Multidosage", "Frequency"), "Route", "Time", "Remarks"}
+                medicines.Append("<td>").Append(HttpUtility.HtmlEncode(row(column).ToString())).Append("</td>")
+            Next
+            medicines.Append("<td>").Append(HttpUtility.HtmlEncode(row("Period").ToString() & " " & row("PeriodTypeDesc").ToString())).Append("</td></tr>")
+        Next
+        divPrescriptions.InnerHtml = medicines.Append("</table>").ToString()
+        divotheradvice.InnerHtml = String.Join("<br />", Rows("OtherAdvice").Select(Function(r) HttpUtility.HtmlEncode(r("ADVICE").ToString())))
+        divPrescPreview.Style("display") = "block"
+    End Sub
+
+    ' The previous prescription's medicines, those ticked or all that may be repeated, become new unsaved rows.
+    Private Sub Repeat(ByVal ticked As Boolean)
+        Dim chosen = rptPreviousPresc.Items.Cast(Of RepeaterItem)().Where(Function(item) item.FindControl("chkSelect").Visible AndAlso (Not ticked OrElse CType(item.FindControl("chkSelect"), HtmlInputCheckBox).Checked)).ToList()
+        If chosen.Count = 0 Then
+            ShowMessage("Select the medicines to repeat.")
+            Return
+        End If
+        Dim previous = Data.Tables("PreviousPresc")
+        For Each item In chosen
+            Dim source = previous.AsEnumerable().First(Function(r) r("Pt_no").ToString() = PtNo AndAlso r("Mod").ToString() = hidPrescriptionPrevMode.Value AndAlso r("ItemSlno").ToString() = Field(item, "hidPrevVsnOrder"))
+            Dim row = NewItemRow()
+            For Each column As DataColumn In previous.Columns
+                If row.Table.Columns.Contains(column.ColumnName) AndAlso Not {"Pt_no", "IpNo", "ItemSlno", "PrescDate", "doctorname", "Billed", "Status", "RemoveReason"}.Contains(column.ColumnName) Then row(column.ColumnName) = source(column)
+            Next
+            row("Status") = 2
+            row.Table.Rows.Add(row)
+        Next
+        SaveData()
+        BindItems()
+    End Sub
+
+    Private Sub Repeat_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnRepeatSelected.ServerClick, btnRepeatAll.ServerClick
+        Repeat(sender Is btnRepeatSelected)
+    End Sub
+
+    ' The views of the patient's earlier medicines, by the button that shows them.
+    Private Shared ReadOnly PreviousModes As New Dictionary(Of String, String) From {{"btnPrevious", "L"}, {"btnEventHistory", "E"}, {"btnDischargeMed", "D"}, {"btnOPPrescriptions", "O"}, {"btnPostOP", "P"}}
+
+    Private Sub Previous_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrevious.ServerClick, btnEventHistory.ServerClick, btnDischargeMed.ServerClick, btnOPPrescriptions.ServerClick, btnPostOP.ServerClick
+        ShowPrevious(PreviousModes(CType(sender, Control).ID))
     End Sub
 
     ' A field of the entry in the current prescription's footer.
