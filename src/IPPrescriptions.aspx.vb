@@ -62,6 +62,19 @@ Partial Class EMR_IPPrescriptions
         Return Data.Tables(table).AsEnumerable().Where(Function(r) r("Pt_no").ToString() = PtNo AndAlso r("IpNo").ToString() = IpNo)
     End Function
 
+    ' A new row of a table for the patient and the admission of the query, not yet added.
+    Private Function NewRow(ByVal table As String) As DataRow
+        Dim row = Data.Tables(table).NewRow()
+        row("Pt_no") = PtNo
+        row("IpNo") = IpNo
+        Return row
+    End Function
+
+    ' The serial number after the highest ItemSlno of a table's rows for this admission.
+    Private Function NextItemSlno(ByVal table As String) As Integer
+        Return Rows(table).Select(Function(r) CInt(r("ItemSlno"))).DefaultIfEmpty(0).Max() + 1
+    End Function
+
     ' A view of these rows, for binding.
     Private Function View(ByVal table As String, ByVal selected As IEnumerable(Of DataRow)) As DataView
         Dim copy As DataTable = Data.Tables(table).Clone()
@@ -111,11 +124,12 @@ Partial Class EMR_IPPrescriptions
 
     ' Shows one view of the patient's earlier medicines in rptPreviousPresc: L previous prescriptions,
     ' E the history of changes, D discharge medicines, O the last out-patient prescription, P post-operative.
+    Private Shared ReadOnly PreviousTitles As New Dictionary(Of String, String) From {{"L", "Previous Prescriptions"}, {"E", "Event History"}, {"D", "Discharge Medicines"}, {"O", "Last OP Prescriptions"}, {"P", "Post-Operative Medicines"}}
+
     Private Sub ShowPrevious(ByVal mode As String)
-        Dim titles As New Dictionary(Of String, String) From {{"L", "Previous Prescriptions"}, {"E", "Event History"}, {"D", "Discharge Medicines"}, {"O", "Last OP Prescriptions"}, {"P", "Post-Operative Medicines"}}
         Dim shown = Data.Tables("PreviousPresc").AsEnumerable().Where(Function(r) r("Pt_no").ToString() = PtNo AndAlso r("Mod").ToString() = mode).ToList()
         hidPrescriptionPrevMode.Value = mode
-        lblDescription.Text = titles(mode)
+        lblDescription.Text = PreviousTitles(mode)
         lblDate.Text = If(shown.Count = 0, "", shown(shown.Count - 1)("PrescDate").ToString())
         Bind(rptPreviousPresc, "PreviousPresc", shown)
     End Sub
@@ -217,10 +231,8 @@ Partial Class EMR_IPPrescriptions
 
     ' A new unsaved row of the current prescription, by the doctor of the query, not yet added.
     Private Function NewItemRow() As DataRow
-        Dim row = Data.Tables("ItemSelection").NewRow()
-        row("Pt_no") = PtNo
-        row("IpNo") = IpNo
-        row("ItemSlno") = Rows("ItemSelection").Select(Function(r) CInt(r("ItemSlno"))).DefaultIfEmpty(0).Max() + 1
+        Dim row = NewRow("ItemSelection")
+        row("ItemSlno") = NextItemSlno("ItemSelection")
         row("Slno") = row("ItemSlno")
         row("SerialNo") = row("ItemSlno")
         row("DoCode") = Request.QueryString("DoCode")
@@ -405,10 +417,8 @@ Partial Class EMR_IPPrescriptions
                     Return
                 End If
                 Dim itemCode = EntryField("txtFootItemCode")
-                Dim row = Data.Tables("TaperedFreq").NewRow()
-                row("Pt_no") = PtNo
-                row("IpNo") = IpNo
-                row("ItemSlno") = Rows("TaperedFreq").Select(Function(r) CInt(r("ItemSlno"))).DefaultIfEmpty(0).Max() + 1
+                Dim row = NewRow("TaperedFreq")
+                row("ItemSlno") = NextItemSlno("TaperedFreq")
                 row("ItemCode") = itemCode
                 row("Vsn_Order") = Rows("TaperedFreq").Count(Function(r) r("ItemCode").ToString() = itemCode) + 1
                 row("Dose") = Field(e.Item, "txtFooterDose")
@@ -419,7 +429,7 @@ Partial Class EMR_IPPrescriptions
                 Dim period = CType(e.Item.FindControl("cmbPeriod"), HtmlSelect)
                 row("PeriodType") = period.Value
                 row("PeriodTypeDesc") = period.Items(period.SelectedIndex).Text
-                Data.Tables("TaperedFreq").Rows.Add(row)
+                row.Table.Rows.Add(row)
                 SaveData()
                 BindTapered(itemCode)
         End Select
@@ -441,15 +451,13 @@ Partial Class EMR_IPPrescriptions
             Return Nothing
         End If
         Dim last = list.Items.Cast(Of RepeaterItem)().LastOrDefault()
-        Dim row = Data.Tables(table).NewRow()
-        row("Pt_no") = PtNo
-        row("IpNo") = IpNo
+        Dim row = NewRow(table)
         row("ItemCode") = If(last Is Nothing, EntryField("txtFootItemCode"), Field(last, "hdnItemCode"))
         row("FreqCode") = If(last Is Nothing, hidFreqFMcode.Value, Field(last, "hdnFreqCode"))
         row("FreqName") = If(last Is Nothing, "", Field(last, "hdnFreqName"))
         row("FreqId") = list.Items.Cast(Of RepeaterItem)().Select(Function(item) CInt(Val(Field(item, "hdnFreqId")))).DefaultIfEmpty(0).Max() + 1
         row("FreqTime") = ""
-        Data.Tables(table).Rows.Add(row)
+        row.Table.Rows.Add(row)
         Return row
     End Function
 
@@ -480,12 +488,10 @@ Partial Class EMR_IPPrescriptions
             Return
         End If
         Dim first = Rptr_TimeTable.Items.Cast(Of RepeaterItem)().FirstOrDefault()
-        Dim row = Data.Tables("TimeTable").NewRow()
-        row("Pt_no") = PtNo
-        row("IpNo") = IpNo
+        Dim row = NewRow("TimeTable")
         row("ItemCode") = If(first Is Nothing, EntryField("txtFootItemCode"), Field(first, "hdnItemCode"))
         row("FreqTime") = Field(e.Item, "txt_FooterFreqTime")
-        Data.Tables("TimeTable").Rows.Add(row)
+        row.Table.Rows.Add(row)
         SaveData()
         Bind(Rptr_TimeTable, "TimeTable", Rows("TimeTable"))
     End Sub
