@@ -87,7 +87,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim container As RepeaterItem
         Dim target As ImageButton = CType(sender, ImageButton)
         container = CType(target.BindingContainer, RepeaterItem)
-        target.CommandArgument = Convert.ToString(container.DataItem("FreqCode") + ";" + container.DataItem("FreqId"), CultureInfo.CurrentCulture)
+        target.CommandArgument = Convert.ToString(container.DataItem("FreqCode") & ";" & container.DataItem("FreqId"), CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
