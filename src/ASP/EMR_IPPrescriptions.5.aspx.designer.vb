@@ -242,7 +242,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim container As RepeaterItem
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         container = CType(target.BindingContainer, RepeaterItem)
-        target.SetDataBoundString(0, Convert.ToString(IIf(container.DataItem("IMC_STATUS").ToString() = "N", IIf(Val(container.DataItem("Status").ToString()) = 1, "", "class='TableData ClsItemStrike'"), "TableData"), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(IIf(container.DataItem("IMC_STATUS").ToString() = "N", IIf(Val(container.DataItem("Status").ToString()) = 1, "", "class='TableData ClsItemStrike'"), "class='TableData'"), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(container.ItemIndex + 1, CultureInfo.CurrentCulture))
         target.SetDataBoundString(2, HttpUtility.HtmlEncode(Convert.ToString(container.DataItem("PrescDate"), CultureInfo.CurrentCulture)))
         target.SetDataBoundString(3, HttpUtility.HtmlEncode(Convert.ToString(container.DataItem("doctorname"), CultureInfo.CurrentCulture)))
