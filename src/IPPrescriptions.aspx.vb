@@ -126,8 +126,12 @@ Partial Class EMR_IPPrescriptions
     ' E the history of changes, D discharge medicines, O the last out-patient prescription, P post-operative.
     Private Shared ReadOnly PreviousTitles As New Dictionary(Of String, String) From {{"L", "Previous Prescriptions"}, {"E", "Event History"}, {"D", "Discharge Medicines"}, {"O", "Last OP Prescriptions"}, {"P", "Post-Operative Medicines"}}
 
+    Private Function PreviousRows(ByVal mode As String) As IEnumerable(Of DataRow)
+        Return Data.Tables("PreviousPresc").AsEnumerable().Where(Function(r) r("Pt_no").ToString() = PtNo AndAlso r("Mod").ToString() = mode)
+    End Function
+
     Private Sub ShowPrevious(ByVal mode As String)
-        Dim shown = Data.Tables("PreviousPresc").AsEnumerable().Where(Function(r) r("Pt_no").ToString() = PtNo AndAlso r("Mod").ToString() = mode).ToList()
+        Dim shown = PreviousRows(mode).ToList()
         hidPrescriptionPrevMode.Value = mode
         lblDescription.Text = PreviousTitles(mode)
         lblDate.Text = If(shown.Count = 0, "", shown(shown.Count - 1)("PrescDate").ToString())
@@ -296,14 +300,18 @@ Partial Class EMR_IPPrescriptions
         {"Strength", "txtItemStrength"}, {"Dosage", "txtItemDosage"}, {"UOM", "txtItemUOM"}, {"Frequency", "txtItemFrequency"},
         {"Route", "txtItemRoute"}, {"Time", "txtItemTime"}, {"Remarks", "txtItemRemarks"}, {"Period", "txtItemPeriod"}, {"Total_Qty", "txtItemTotalQty"}}
 
+    ' The frequency box shows the multi-dosage where the row has no frequency.
+    Private Shared Function FrequencyColumn(ByVal row As DataRow) As String
+        Return If(IsDBNull(row("Frequency")), "Multidosage", "Frequency")
+    End Function
+
     ' Saves the current prescription: the rows take their edited values and the unsaved rows become saved.
     Private Sub btSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btSave.Click
         Dim changed = 0
         For Each item As RepeaterItem In rptItemSelection.Items
             Dim row = ItemRow(Field(item, "hidItemSlno"))
             For i = 0 To RowInputs.GetUpperBound(0)
-                ' The frequency box shows the multi-dosage where the row has no frequency.
-                Dim column = If(RowInputs(i, 0) = "Frequency" AndAlso IsDBNull(row("Frequency")), "Multidosage", RowInputs(i, 0))
+                Dim column = If(RowInputs(i, 0) = "Frequency", FrequencyColumn(row), RowInputs(i, 0))
                 If Field(item, RowInputs(i, 1)) <> row(column).ToString() Then
                     row(column) = Field(item, RowInputs(i, 1))
                     changed += 1
@@ -340,7 +348,7 @@ Partial Class EMR_IPPrescriptions
         Dim medicines As New Text.StringBuilder("<table>")
         For Each row In Rows("ItemSelection")
             medicines.Append("<tr>")
-            For Each column In {"MedicineName", "Strength", "Dosage", "UOM", If(IsDBNull(row("Frequency")), "Multidosage", "Frequency"), "Route", "Time", "Remarks"}
+            For Each column In {"MedicineName", "Strength", "Dosage", "UOM", FrequencyColumn(row), "Route", "Time", "Remarks"}
                 medicines.Append("<td>").Append(HttpUtility.HtmlEncode(row(column).ToString())).Append("</td>")
             Next
             medicines.Append("<td>").Append(HttpUtility.HtmlEncode(row("Period").ToString() & " " & row("PeriodTypeDesc").ToString())).Append("</td></tr>")
@@ -359,7 +367,7 @@ Partial Class EMR_IPPrescriptions
         End If
         Dim previous = Data.Tables("PreviousPresc")
         For Each item In chosen
-            Dim source = previous.AsEnumerable().First(Function(r) r("Pt_no").ToString() = PtNo AndAlso r("Mod").ToString() = hidPrescriptionPrevMode.Value AndAlso r("ItemSlno").ToString() = Field(item, "hidPrevVsnOrder"))
+            Dim source = PreviousRows(hidPrescriptionPrevMode.Value).First(Function(r) r("ItemSlno").ToString() = Field(item, "hidPrevVsnOrder"))
             Dim row = NewItemRow()
             For Each column As DataColumn In previous.Columns
                 If row.Table.Columns.Contains(column.ColumnName) AndAlso Not {"Pt_no", "IpNo", "ItemSlno", "PrescDate", "doctorname", "Billed", "Status", "RemoveReason"}.Contains(column.ColumnName) Then row(column.ColumnName) = source(column)
@@ -435,10 +443,15 @@ Partial Class EMR_IPPrescriptions
         End Select
     End Sub
 
+    ' The row of a time list's item, by its ItemCode and FreqId.
+    Private Function TimeRow(ByVal table As String, ByVal item As Control) As DataRow
+        Return Rows(table).FirstOrDefault(Function(r) r("ItemCode").ToString() = Field(item, "hdnItemCode") AndAlso r("FreqId").ToString() = Field(item, "hdnFreqId"))
+    End Function
+
     ' Takes the times typed in a time list into its table, and tells whether every time is given.
     Private Function TakeTimes(ByVal list As Repeater, ByVal table As String) As Boolean
         For Each item As RepeaterItem In list.Items
-            Dim row = Rows(table).FirstOrDefault(Function(r) r("ItemCode").ToString() = Field(item, "hdnItemCode") AndAlso r("FreqId").ToString() = Field(item, "hdnFreqId"))
+            Dim row = TimeRow(table, item)
             If row IsNot Nothing Then row("FreqTime") = Field(item, "txtFreqTime")
         Next
         Return list.Items.Cast(Of RepeaterItem)().All(Function(item) Field(item, "txtFreqTime") <> "")
@@ -509,8 +522,7 @@ Partial Class EMR_IPPrescriptions
     ' Choosing another description applies it to the row of that list.
     Protected Sub ddlDosgDescription_OnSelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
         Dim list = CType(sender, DropDownList)
-        Dim item = list.NamingContainer
-        Dim row = Rows("DosageSetting").First(Function(r) r("ItemCode").ToString() = Field(item, "hdnItemCode") AndAlso r("FreqId").ToString() = Field(item, "hdnFreqId"))
+        Dim row = TimeRow("DosageSetting", list.NamingContainer)
         row("FreqName") = list.SelectedValue
         SaveData()
         BindDosageSettings(row("ItemCode").ToString())
