@@ -7,7 +7,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlbtnMultyDosageOK() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim button As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         Me.btnMultyDosageOK = button
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
@@ -15,25 +14,21 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton")
         button.Value = "Add"
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 60px;")
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidDosageSave() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         Me.hidDosageSave = hidden
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidDosageSave"
         hidden.Value = "0"
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlbtnMultiDosageClose() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim button As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         Me.btnMultiDosageClose = button
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
@@ -41,13 +36,11 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton")
         button.Value = "Close"
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 60px;")
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControldivTaperedFrequency() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.divTaperedFrequency = div
         div.TemplateControl = Me
@@ -74,13 +67,11 @@ Partial Public Class emr_ipprescriptions_aspx
         closeButton = Me.__BuildControlbtnMultiDosageClose()
         parser.AddParsedSubObject(closeButton)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl("                                                   " & vbCrLf & "                                        </div>" & vbCrLf & "                                    </div>" & vbCrLf & "                                "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlImageButton1() As System.Web.UI.WebControls.ImageButton
-        Dim result As System.Web.UI.WebControls.ImageButton
         Dim button As System.Web.UI.WebControls.ImageButton = New System.Web.UI.WebControls.ImageButton()
         Me.ImageButton1 = button
         button.TemplateControl = Me
@@ -89,8 +80,7 @@ Partial Public Class emr_ipprescriptions_aspx
         button.ID = "ImageButton1"
         button.ToolTip = "Close"
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-top: 2px; position: absolute; width: 19px; height: 22px; right: 1px;")
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -101,14 +91,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control316() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFreqId"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control316
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control316(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -120,14 +108,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control317() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFreqName"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control317
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control317(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -139,14 +125,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control318() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnItemCode"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control318
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control318(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -158,14 +142,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control319() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim literal As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                                    ")
         literal.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler literal.DataBinding, AddressOf Me.__DataBind__control319
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control319(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -177,14 +159,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control320() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFreqCode"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control320
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control320(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -196,15 +176,13 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control321() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim textBox As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         textBox.TemplateControl = Me
         CType(textBox, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
         CType(textBox, System.Web.UI.IAttributeAccessor).SetAttribute("readonly", "")
         textBox.ID = "txtFreqTime"
         AddHandler textBox.DataBinding, AddressOf Me.__DataBinding__control321
-        result = textBox
-        Return result
+        Return textBox
     End Function
 
     Public Sub __DataBinding__control321(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -242,7 +220,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control323() As System.Web.UI.WebControls.ImageButton
-        Dim result As System.Web.UI.WebControls.ImageButton
         Dim button As System.Web.UI.WebControls.ImageButton = New System.Web.UI.WebControls.ImageButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -251,8 +228,7 @@ Partial Public Class emr_ipprescriptions_aspx
         button.CssClass = "NewButton"
         button.ID = "btnAddFreqTime"
         button.ToolTip = "AddTime"
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -267,7 +243,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlrptChildTime() As System.Web.UI.WebControls.Repeater
-        Dim result As System.Web.UI.WebControls.Repeater
         Dim repeater As System.Web.UI.WebControls.Repeater = New System.Web.UI.WebControls.Repeater()
         Me.rptChildTime = repeater
         repeater.TemplateControl = Me
@@ -275,202 +250,169 @@ Partial Public Class emr_ipprescriptions_aspx
         repeater.ItemTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control315))
         repeater.FooterTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control322))
         repeater.ID = "rptChildTime"
-        result = repeater
-        Return result
+        Return repeater
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControltxtDosageDesc() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim textBox As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         Me.txtDosageDesc = textBox
         textBox.TemplateControl = Me
         CType(textBox, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
         textBox.ID = "txtDosageDesc"
-        result = textBox
-        Return result
+        Return textBox
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlhidFreqFMcode() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         Me.hidFreqFMcode = hidden
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidFreqFMcode"
         hidden.Value = ""
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlbtnDosageSetting() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim button As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         Me.btnDosageSetting = button
         button.TemplateControl = Me
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
         button.ID = "btnDosageSetting"
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none")
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewPatNo() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewPatNo = label
         label.ID = "lblPreviewPatNo"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewPatName() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewPatName = label
         label.ID = "lblPreviewPatName"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewAddress() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewAddress = label
         label.ID = "lblPreviewAddress"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblGenderAge() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblGenderAge = label
         label.ID = "lblGenderAge"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewAdmitDate() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewAdmitDate = label
         label.ID = "lblPreviewAdmitDate"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewMobile() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewMobile = label
         label.ID = "lblPreviewMobile"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewAdmitDate1() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewAdmitDate1 = label
         label.ID = "lblPreviewAdmitDate1"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewHome() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewHome = label
         label.ID = "lblPreviewHome"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblDocName() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblDocName = label
         label.ID = "lblDocName"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControllblPreviewEmail() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim label As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("label")
         Me.lblPreviewEmail = label
         label.ID = "lblPreviewEmail"
         Dim parser As System.Web.UI.IParserAccessor = CType(label, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
-        result = label
-        Return result
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControldivPrescriptions() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.divPrescriptions = div
         div.ID = "divPrescriptions"
         Dim parser As System.Web.UI.IParserAccessor = CType(div, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControldivotheradvice() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.divotheradvice = div
         div.ID = "divotheradvice"
         Dim parser As System.Web.UI.IParserAccessor = CType(div, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControldivSpecialCare() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.divSpecialCare = div
         div.ID = "divSpecialCare"
         Dim parser As System.Web.UI.IParserAccessor = CType(div, System.Web.UI.IParserAccessor)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
-        result = div
-        Return result
+        Return div
     End Function
 End Class
 End Namespace

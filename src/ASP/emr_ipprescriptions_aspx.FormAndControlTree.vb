@@ -11,106 +11,87 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnTRSlno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnTRSlno = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnTRSlno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnHidePrescColumn() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnHidePrescColumn = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnHidePrescColumn"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnTemplateStyle() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnTemplateStyle = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnTemplateStyle"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnEnableDugSchedule() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnEnableDugSchedule = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnEnableDugSchedule"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnRenameDosageUOM() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnRenameDosageUOM = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnRenameDosageUOM"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnEnableActiveMedIPPresc() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnEnableActiveMedIPPresc = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnEnableActiveMedIPPresc"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnInsSlno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnInsSlno = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnInsSlno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidScCode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidScCode = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidScCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnAutoDrugSchedule() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnAutoDrugSchedule = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnAutoDrugSchedule"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnXMLGenerate() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         btnXMLGenerate = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -118,13 +99,11 @@ Partial Public Class emr_ipprescriptions_aspx
         ctrl.CssClass = "NewButton hideclass"
         ctrl.Text = "Send to DHPO"
         CType(ctrl, IAttributeAccessor).SetAttribute("Style", "margin-right: 40px;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnRepeat() As HtmlButton
-        Dim result As HtmlButton
         Dim ctrl As HtmlButton = New HtmlButton()
         btnRepeat = ctrl
         ctrl.ID = "btnRepeat"
@@ -132,47 +111,39 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidRepeatNonBilled() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidRepeatNonBilled = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidRepeatNonBilled"
         ctrl.Value = "0"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlconfirm_value() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         confirm_value = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "confirm_value"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnScheduleAlert() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnScheduleAlert = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnScheduleAlert"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivconfirmation() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         divconfirmation = ctrl
         ctrl.ID = "divconfirmation"
@@ -180,26 +151,22 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 20%; text-align: center; padding-top: 3%; padding-bottom: 2%; font-size: 12px; font-weight: bold; display: none;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtDiscontReason() As HtmlTextArea
-        Dim result As HtmlTextArea
         Dim ctrl As HtmlTextArea = New HtmlTextArea()
         txtDiscontReason = ctrl
         ctrl.ID = "txtDiscontReason"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 90%")
         CType(ctrl, IAttributeAccessor).SetAttribute("maxlength", "400")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivDiscontinue() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         divDiscontinue = ctrl
         ctrl.ID = "divDiscontinue"
@@ -211,38 +178,32 @@ Partial Public Class emr_ipprescriptions_aspx
         ctlTxtDiscontReason = __BuildControltxtDiscontReason()
         parser.AddParsedSubObject(ctlTxtDiscontReason)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                </td>" & vbCrLf & "                </tr>" & vbCrLf & "            </table>" & vbCrLf & "        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivAllergy() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         divAllergy = ctrl
         ctrl.ID = "divAllergy"
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl("  " & vbCrLf & "        "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtreasons() As HtmlTextArea
-        Dim result As HtmlTextArea
         Dim ctrl As HtmlTextArea = New HtmlTextArea()
         txtreasons = ctrl
         ctrl.ID = "txtreasons"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 80%")
         CType(ctrl, IAttributeAccessor).SetAttribute("maxlength", "90")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPrescription() As HtmlForm
-        Dim result As HtmlForm
         Dim ctrl As HtmlForm = New HtmlForm()
         Prescription = ctrl
         ctrl.ID = "Prescription"
@@ -450,8 +411,7 @@ Partial Public Class emr_ipprescriptions_aspx
         ctlTxtreasons = __BuildControltxtreasons()
         parser.AddParsedSubObject(ctlTxtreasons)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                </td>" & vbCrLf & "            </tr>" & vbCrLf & "        </table>" & vbCrLf & "    </div>      " & vbCrLf & "      " & vbCrLf & "    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>

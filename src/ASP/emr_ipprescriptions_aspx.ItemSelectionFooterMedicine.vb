@@ -9,8 +9,7 @@ Namespace ASP
             tmp = New System.Web.UI.HtmlControls.HtmlInputHidden()
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootGeneric"
-            __BuildControl__control192 = tmp
-            Return __BuildControl__control192
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -20,8 +19,7 @@ Namespace ASP
             tmp = New System.Web.UI.HtmlControls.HtmlInputHidden()
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootFavourite"
-            __BuildControl__control193 = tmp
-            Return __BuildControl__control193
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -31,8 +29,7 @@ Namespace ASP
             tmp = New System.Web.UI.HtmlControls.HtmlInputHidden()
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootSaveAndEdit"
-            __BuildControl__control194 = tmp
-            Return __BuildControl__control194
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -43,8 +40,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidControlledDrug"
             tmp.Value = ""
-            __BuildControl__control195 = tmp
-            Return __BuildControl__control195
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -55,8 +51,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootPrescEndDate"
             tmp.Value = ""
-            __BuildControl__control196 = tmp
-            Return __BuildControl__control196
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -67,8 +62,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootPrescStartDate"
             tmp.Value = ""
-            __BuildControl__control197 = tmp
-            Return __BuildControl__control197
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -79,8 +73,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootDrugMarked"
             tmp.Value = ""
-            __BuildControl__control198 = tmp
-            Return __BuildControl__control198
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -91,8 +84,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootRemoveReason"
             tmp.Value = ""
-            __BuildControl__control199 = tmp
-            Return __BuildControl__control199
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -103,8 +95,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootPdcSlno"
             tmp.Value = ""
-            __BuildControl__control200 = tmp
-            Return __BuildControl__control200
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -115,8 +106,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootopnkey"
             tmp.Value = ""
-            __BuildControl__control201 = tmp
-            Return __BuildControl__control201
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -127,8 +117,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootDoCode"
             tmp.Value = ""
-            __BuildControl__control202 = tmp
-            Return __BuildControl__control202
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -139,8 +128,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootDrslno"
             tmp.Value = ""
-            __BuildControl__control203 = tmp
-            Return __BuildControl__control203
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -151,8 +139,7 @@ Namespace ASP
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootActMedRptReason"
             tmp.Value = ""
-            __BuildControl__control204 = tmp
-            Return __BuildControl__control204
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -162,8 +149,7 @@ Namespace ASP
             tmp = New System.Web.UI.HtmlControls.HtmlInputHidden()
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootScheme"
-            __BuildControl__control205 = tmp
-            Return __BuildControl__control205
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -277,8 +263,7 @@ Namespace ASP
 
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
-            __BuildControl__control189 = tmp
-            Return __BuildControl__control189
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -296,8 +281,7 @@ Namespace ASP
             tmp.Attributes("style") = "width: 95%;"
             tmp.MaxLength = 100
             tmp.Attributes("class") = "Mandatory"
-            __BuildControl__control206 = tmp
-            Return __BuildControl__control206
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -308,8 +292,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "txtFootItemCode"
-            __BuildControl__control207 = tmp
-            Return __BuildControl__control207
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -320,8 +303,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootItem"
-            __BuildControl__control208 = tmp
-            Return __BuildControl__control208
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -332,8 +314,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootCatagory"
-            __BuildControl__control209 = tmp
-            Return __BuildControl__control209
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -344,8 +325,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootIsconsumable"
-            __BuildControl__control210 = tmp
-            Return __BuildControl__control210
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -356,8 +336,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootCategoryAlias"
-            __BuildControl__control211 = tmp
-            Return __BuildControl__control211
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -371,8 +350,7 @@ Namespace ASP
             tmp.ID = "txtStrength"
             tmp.Attributes("style") = "width: 88%; text-align: left;"
             tmp.MaxLength = 15
-            __BuildControl__control213 = tmp
-            Return __BuildControl__control213
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -396,8 +374,7 @@ Namespace ASP
 
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
-            __BuildControl__control212 = tmp
-            Return __BuildControl__control212
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -413,8 +390,7 @@ Namespace ASP
             tmp.MaxLength = 5
             tmp.Attributes("class") = "Mandatory"
             tmp.Attributes("onkeypress") = "return numDotOnly(event);"
-            __BuildControl__control215 = tmp
-            Return __BuildControl__control215
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -424,8 +400,7 @@ Namespace ASP
             tmp = New System.Web.UI.HtmlControls.HtmlInputHidden()
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hdn_FooterDoseTime"
-            __BuildControl__control216 = tmp
-            Return __BuildControl__control216
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -454,8 +429,7 @@ Namespace ASP
 
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
-            __BuildControl__control214 = tmp
-            Return __BuildControl__control214
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -471,8 +445,7 @@ Namespace ASP
             tmp.Attributes("style") = "width: 84%; text-align: left;"
             tmp.MaxLength = 5
             tmp.Attributes("class") = "Mandatory"
-            __BuildControl__control218 = tmp
-            Return __BuildControl__control218
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -482,8 +455,7 @@ Namespace ASP
             tmp = New System.Web.UI.HtmlControls.HtmlInputHidden()
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootUOMName"
-            __BuildControl__control219 = tmp
-            Return __BuildControl__control219
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -493,8 +465,7 @@ Namespace ASP
             tmp = New System.Web.UI.HtmlControls.HtmlInputHidden()
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootUOMCode"
-            __BuildControl__control220 = tmp
-            Return __BuildControl__control220
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -530,8 +501,7 @@ Namespace ASP
 
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
-            __BuildControl__control217 = tmp
-            Return __BuildControl__control217
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -543,8 +513,7 @@ Namespace ASP
             tmp.ID = "chkTaperedFreq"
             tmp.AutoPostBack = True
             AddHandler tmp.CheckedChanged, AddressOf Me.chkTaperedFreq_CheckedChanged
-            __BuildControl__control222 = tmp
-            Return __BuildControl__control222
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -556,8 +525,7 @@ Namespace ASP
             tmp.CommandName = "AddMultipleFreq"
             tmp.ID = "btnhidmultfreq"
             tmp.Attributes("Style") = "display: none"
-            __BuildControl__control223 = tmp
-            Return __BuildControl__control223
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -587,8 +555,7 @@ Namespace ASP
 
             __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
-            __BuildControl__control221 = tmp
-            Return __BuildControl__control221
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -605,8 +572,7 @@ Namespace ASP
             tmp.Attributes("style") = "width: 91%;"
             tmp.MaxLength = 40
             tmp.Attributes("class") = "Mandatory"
-            __BuildControl__control224 = tmp
-            Return __BuildControl__control224
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -617,8 +583,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootFrequency"
-            __BuildControl__control225 = tmp
-            Return __BuildControl__control225
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -629,8 +594,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "txtFootFrequencyCode"
-            __BuildControl__control226 = tmp
-            Return __BuildControl__control226
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -641,8 +605,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "txtFootSerialNo"
-            __BuildControl__control227 = tmp
-            Return __BuildControl__control227
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -653,8 +616,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootAutoTime"
-            __BuildControl__control228 = tmp
-            Return __BuildControl__control228
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -665,8 +627,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootChangeqty"
-            __BuildControl__control229 = tmp
-            Return __BuildControl__control229
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -677,8 +638,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidFootFMCode"
-            __BuildControl__control230 = tmp
-            Return __BuildControl__control230
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -689,8 +649,7 @@ Namespace ASP
             tmp.TemplateControl = Me
             tmp.Attributes("type") = "hidden"
             tmp.ID = "hidDosageSetting"
-            __BuildControl__control231 = tmp
-            Return __BuildControl__control231
+            Return tmp
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -706,8 +665,7 @@ Namespace ASP
             tmp.CssClass = "NewButton"
             tmp.ID = "ImgClock"
             tmp.ToolTip = "Frequency Time"
-            __BuildControl__control232 = tmp
-            Return __BuildControl__control232
+            Return tmp
         End Function
     End Class
 

@@ -11,7 +11,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control233() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
@@ -22,35 +21,29 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width:87%;")
         ctrl.MaxLength = 10
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control234() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFootRoute"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control235() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "txtFootRouteCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control237() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
         ctrl.Name = "txtTime"
@@ -60,23 +53,19 @@ Partial Public Class emr_ipprescriptions_aspx
         ctrl.MaxLength = 8
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
         CType(ctrl, IAttributeAccessor).SetAttribute("onfocus", "javascript:maskedit()")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control238() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFootTime"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control236() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         CType(cell, IAttributeAccessor).SetAttribute("style", "width: 5%;")
@@ -92,13 +81,11 @@ Partial Public Class emr_ipprescriptions_aspx
         timeHidden = __BuildControl__control238()
         parser.AddParsedSubObject(timeHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                " & vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control239() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
@@ -108,24 +95,20 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 92%;")
         ctrl.MaxLength = 500
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control240() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFootRemarkCode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control242() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
         ctrl.Name = "txtDays"
@@ -136,54 +119,44 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("onkeypress", "return numOnly(event);")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control244() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "H"
         item.Text = "Hours"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control245() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "D"
         item.Selected = True
         item.Text = "Days"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control246() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "W"
         item.Text = "Weeks"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control247() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "M"
         item.Text = "Months"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control243() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As HtmlSelect = New HtmlSelect()
         sel.Name = "cmbPeriod"
         sel.ID = "cmbPeriod"
@@ -198,13 +171,11 @@ Partial Public Class emr_ipprescriptions_aspx
         parser.AddParsedSubObject(weeksItem)
         monthsItem = __BuildControl__control247()
         parser.AddParsedSubObject(monthsItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control241() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.NoWrap = True
@@ -221,54 +192,44 @@ Partial Public Class emr_ipprescriptions_aspx
         periodSelect = __BuildControl__control243()
         parser.AddParsedSubObject(periodSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                " & vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control250() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "IP-Pres"
         item.Selected = True
         item.Text = "IP-Pres"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control251() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Pre-Op"
         item.Text = "Pre-Op"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control252() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Peri-Op"
         item.Text = "Peri-Op"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control253() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Post-Op"
         item.Text = "Post-Op"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control249() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As HtmlSelect = New HtmlSelect()
         sel.Name = "cmbFooterType"
         sel.ID = "cmbFooterType"
@@ -283,13 +244,11 @@ Partial Public Class emr_ipprescriptions_aspx
         parser.AddParsedSubObject(periOpItem)
         postOpItem = __BuildControl__control253()
         parser.AddParsedSubObject(postOpItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control248() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.NoWrap = True
@@ -302,13 +261,11 @@ Partial Public Class emr_ipprescriptions_aspx
         typeSelect = __BuildControl__control249()
         parser.AddParsedSubObject(typeSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control255() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "text")
         ctrl.Name = "txtQty"
@@ -317,13 +274,11 @@ Partial Public Class emr_ipprescriptions_aspx
         ctrl.MaxLength = 5
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
         CType(ctrl, IAttributeAccessor).SetAttribute("onkeypress", "return NumbersOnly(event);")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control254() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.Align = "right"
@@ -336,75 +291,61 @@ Partial Public Class emr_ipprescriptions_aspx
         qtyInput = __BuildControl__control255()
         parser.AddParsedSubObject(qtyInput)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control256() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFootStatus"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control258() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Selected = True
         item.Value = "2"
         item.Text = "Continue"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control259() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "1"
         item.Text = "Stop"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control260() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "3"
         item.Text = "Stop After Course"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control261() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "4"
         item.Text = "Stat & Continue"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control262() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "5"
         item.Text = "Stat"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control257() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As HtmlSelect = New HtmlSelect()
         sel.TemplateControl = Me
         sel.Name = "cmbStatus"
@@ -422,34 +363,28 @@ Partial Public Class emr_ipprescriptions_aspx
         parser.AddParsedSubObject(statContinueItem)
         statItem = __BuildControl__control262()
         parser.AddParsedSubObject(statItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control264() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidfootMark"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control265() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl.ID = "chkfootMark"
         CType(ctrl, IAttributeAccessor).SetAttribute("title", "Add to Drug Schedule")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control263() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.ID = "tdfootermark"
@@ -465,13 +400,11 @@ Partial Public Class emr_ipprescriptions_aspx
         markCheck = __BuildControl__control265()
         parser.AddParsedSubObject(markCheck)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control267() As ImageButton
-        Dim result As ImageButton
         Dim button As ImageButton = New ImageButton()
         button.ApplyStyleSheetSkin(Me)
         CType(button, IAttributeAccessor).SetAttribute("Style", "padding: 2px")
@@ -479,13 +412,11 @@ Partial Public Class emr_ipprescriptions_aspx
         button.CssClass = "NewButton"
         button.ID = "imgOnceOnly"
         button.ToolTip = "Set as once only"
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control266() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.ID = "tdfootOneTimeImage"
@@ -496,36 +427,30 @@ Partial Public Class emr_ipprescriptions_aspx
         onceOnlyButton = __BuildControl__control267()
         parser.AddParsedSubObject(onceOnlyButton)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control269() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidfootonceonly"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control270() As HtmlInputCheckBox
-        Dim result As HtmlInputCheckBox
         Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl.ID = "chkfootonceonly"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
         CType(ctrl, IAttributeAccessor).SetAttribute("title", "Once only Drug")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "onceonly")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control268() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.ID = "tdfootOneTime"
@@ -540,24 +465,20 @@ Partial Public Class emr_ipprescriptions_aspx
         onceOnlyCheck = __BuildControl__control270()
         parser.AddParsedSubObject(onceOnlyCheck)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control271() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFootMrp"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control272() As ImageButton
-        Dim result As ImageButton
         Dim button As ImageButton = New ImageButton()
         button.TemplateControl = Me
         button.ApplyStyleSheetSkin(Me)
@@ -568,24 +489,20 @@ Partial Public Class emr_ipprescriptions_aspx
         button.ID = "imgAdd"
         button.ToolTip = "Add Item"
         button.AlternateText = "Add"
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control273() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidFootItemSlno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control274() As HtmlImage
-        Dim result As HtmlImage
         Dim img As HtmlImage = New HtmlImage()
         img.TemplateControl = Me
         img.Src = "../img/boxclose.png"
@@ -594,31 +511,26 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(img, IAttributeAccessor).SetAttribute("title", "Clear")
         CType(img, IAttributeAccessor).SetAttribute("class", "NewButton")
         CType(img, IAttributeAccessor).SetAttribute("style", "padding: 0px; cursor: pointer;")
-        result = img
-        Return result
+        Return img
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control275() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnFooterDayNo"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control276() As Label
-        Dim result As Label
         Dim lbl As Label = New Label()
         lbl.TemplateControl = Me
         lbl.ApplyStyleSheetSkin(Me)
         lbl.ID = "lblfooterDay"
         CType(lbl, IAttributeAccessor).SetAttribute("class", "lblDay")
-        result = lbl
-        Return result
+        Return lbl
     End Function
 End Class
 End Namespace

@@ -22,14 +22,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control72() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFreqId"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control72
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control72(ByVal sender As Object, ByVal e As EventArgs)
@@ -41,14 +39,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control73() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFreqName"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control73
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control73(ByVal sender As Object, ByVal e As EventArgs)
@@ -60,14 +56,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control74() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnItemCode"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control74
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control74(ByVal sender As Object, ByVal e As EventArgs)
@@ -79,14 +73,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control75() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFMNTime"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control75
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control75(ByVal sender As Object, ByVal e As EventArgs)
@@ -98,14 +90,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control76() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFreqCode"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control76
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control76(ByVal sender As Object, ByVal e As EventArgs)
@@ -117,14 +107,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control77() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                                                    ")
         literal.SetStaticString(1, vbCrLf & "                                                                    ")
         AddHandler literal.DataBinding, AddressOf Me.__DataBind__control77
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control77(ByVal sender As Object, ByVal e As EventArgs)
@@ -136,14 +124,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control78() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnAutoTimeChange"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control78
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control78(ByVal sender As Object, ByVal e As EventArgs)
@@ -155,14 +141,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control79() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnQty"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control79
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control79(ByVal sender As Object, ByVal e As EventArgs)
@@ -174,14 +158,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control80() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnPdcSlno"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control80
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control80(ByVal sender As Object, ByVal e As EventArgs)
@@ -193,14 +175,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control81() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnfreqItemSlno"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control81
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control81(ByVal sender As Object, ByVal e As EventArgs)
@@ -212,14 +192,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control82() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnDosage"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control82
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control82(ByVal sender As Object, ByVal e As EventArgs)
@@ -231,14 +209,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control83() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnFreqTime"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control83
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control83(ByVal sender As Object, ByVal e As EventArgs)
@@ -250,14 +226,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control84() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdnVsnOrder"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control84
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control84(ByVal sender As Object, ByVal e As EventArgs)
@@ -321,24 +295,20 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control68() As Repeater
-        Dim result As Repeater
         Dim savedFreqRepeater As Repeater = New Repeater()
         savedFreqRepeater.TemplateControl = Me
         savedFreqRepeater.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control69))
         savedFreqRepeater.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control71))
         savedFreqRepeater.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control85))
         savedFreqRepeater.ID = "rptSavedMultiFreq"
-        result = savedFreqRepeater
-        Return result
+        Return savedFreqRepeater
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control88() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(1, 1)
         AddHandler literal.DataBinding, AddressOf Me.__DataBind__control88
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control88(ByVal sender As Object, ByVal e As EventArgs)
@@ -350,33 +320,28 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control87() As HtmlTextArea
-        Dim result As HtmlTextArea
         Dim textArea As HtmlTextArea = New HtmlTextArea()
         textArea.ID = "txtInsulinDosageItem"
         CType(textArea, IAttributeAccessor).SetAttribute("style", "width: 96%; min-height: 71px; margin-left: 1px;float:left;")
         Dim dosageLiteral As DataBoundLiteralControl = __BuildControl__control88()
         Dim parser As IParserAccessor = textArea
         parser.AddParsedSubObject(dosageLiteral)
-        result = textArea
-        Return result
+        Return textArea
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control89() As ImageButton
-        Dim result As ImageButton
         Dim button As ImageButton = New ImageButton()
         button.ApplyStyleSheetSkin(Me)
         button.ImageUrl = "../Img/Approved.png"
         button.CssClass = "NewButton"
         button.ID = "btnItemInsertInsulinFreq"
         button.ToolTip = "Add Dosage"
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control86() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim insulinDiv As HtmlGenericControl = New HtmlGenericControl("div")
         insulinDiv.TemplateControl = Me
         insulinDiv.ID = "divinsulinDescItem"
@@ -392,19 +357,16 @@ Partial Public Class emr_ipprescriptions_aspx
         insertButton = __BuildControl__control89()
         parser.AddParsedSubObject(insertButton)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        </div>  " & vbCrLf & "                                                    "))
-        result = insulinDiv
-        Return result
+        Return insulinDiv
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control91() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         literal.SetStaticString(0, vbCrLf & "                                            <label class=""ClsNotEdit"" >")
         literal.SetStaticString(1, "</label>" & vbCrLf & "                                                ")
         AddHandler literal.DataBinding, AddressOf Me.__DataBind__control91
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control91(ByVal sender As Object, ByVal e As EventArgs)
@@ -416,15 +378,13 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control92() As HtmlInputText
-        Dim result As HtmlInputText
         Dim timeInput As HtmlInputText = New HtmlInputText()
         CType(timeInput, IAttributeAccessor).SetAttribute("type", "text")
         CType(timeInput, IAttributeAccessor).SetAttribute("class", "ClsEdit")
         timeInput.ID = "txtItemTime"
         CType(timeInput, IAttributeAccessor).SetAttribute("style", "width:92%;")
         AddHandler timeInput.DataBinding, AddressOf Me.__DataBinding__control92
-        result = timeInput
-        Return result
+        Return timeInput
     End Function
 End Class
 End Namespace

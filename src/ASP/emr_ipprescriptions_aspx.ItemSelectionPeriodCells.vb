@@ -20,7 +20,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control90() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.ID = "tdItemTime"
@@ -34,19 +33,16 @@ Partial Public Class emr_ipprescriptions_aspx
         timeInput = __BuildControl__control92()
         parser.AddParsedSubObject(timeInput)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control93() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         literal.SetStaticString(0, vbCrLf & "                                            <td style=""word-break: break-word; white-space: normal;"">" & vbCrLf & "                                                <label class=""ClsNotEdit"" >")
         literal.SetStaticString(1, "</label>" & vbCrLf & "                                                ")
         AddHandler literal.DataBinding, AddressOf Me.__DataBind__control93
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control93(ByVal sender As Object, ByVal e As EventArgs)
@@ -58,15 +54,13 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control94() As HtmlInputText
-        Dim result As HtmlInputText
         Dim remarksInput As HtmlInputText = New HtmlInputText()
         CType(remarksInput, IAttributeAccessor).SetAttribute("type", "text")
         remarksInput.ID = "txtItemRemarks"
         CType(remarksInput, IAttributeAccessor).SetAttribute("class", "ClsEdit")
         CType(remarksInput, IAttributeAccessor).SetAttribute("style", "width:92%;")
         AddHandler remarksInput.DataBinding, AddressOf Me.__DataBinding__control94
-        result = remarksInput
-        Return result
+        Return remarksInput
     End Function
 
     Public Sub __DataBinding__control94(ByVal sender As Object, ByVal e As EventArgs)
@@ -79,14 +73,12 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control96() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(3, 2)
         literal.SetStaticString(0, vbCrLf & "                                                <label class=""ClsNotEdit"" >")
         literal.SetStaticString(1, "")
         literal.SetStaticString(2, "</label>" & vbCrLf & "                                                ")
         AddHandler literal.DataBinding, AddressOf Me.__DataBind__control96
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control96(ByVal sender As Object, ByVal e As EventArgs)
@@ -99,15 +91,13 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control97() As HtmlInputText
-        Dim result As HtmlInputText
         Dim periodInput As HtmlInputText = New HtmlInputText()
         CType(periodInput, IAttributeAccessor).SetAttribute("type", "text")
         CType(periodInput, IAttributeAccessor).SetAttribute("class", "ClsEdit")
         periodInput.ID = "txtItemPeriod"
         CType(periodInput, IAttributeAccessor).SetAttribute("style", "width:23%;text-align:right;")
         AddHandler periodInput.DataBinding, AddressOf Me.__DataBinding__control97
-        result = periodInput
-        Return result
+        Return periodInput
     End Function
 
     Public Sub __DataBinding__control97(ByVal sender As Object, ByVal e As EventArgs)
@@ -120,48 +110,39 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control99() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "H"
         item.Text = "Hours"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control100() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Selected = True
         item.Value = "D"
         item.Text = "Days"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control101() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "W"
         item.Text = "Weeks"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control102() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "M"
         item.Text = "Months"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control98() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As HtmlSelect = New HtmlSelect()
         CType(sel, IAttributeAccessor).SetAttribute("class", "ClsEdit")
         sel.ID = "cmbItemPeriod"
@@ -178,8 +159,7 @@ Partial Public Class emr_ipprescriptions_aspx
         parser.AddParsedSubObject(weeksItem)
         monthsItem = __BuildControl__control102()
         parser.AddParsedSubObject(monthsItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     Public Sub __DataBinding__control98(ByVal sender As Object, ByVal e As EventArgs)
@@ -191,7 +171,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control95() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.ID = "tdItemPeriod"
@@ -209,54 +188,44 @@ Partial Public Class emr_ipprescriptions_aspx
         periodSelect = __BuildControl__control98()
         parser.AddParsedSubObject(periodSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control105() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "IP-Pres"
         item.Selected = True
         item.Text = "IP-Pres"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control106() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Pre-Op"
         item.Text = "Pre-Op"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control107() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Peri-Op"
         item.Text = "Peri-Op"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control108() As ListItem
-        Dim result As ListItem
         Dim item As ListItem = New ListItem()
         item.Value = "Post-Op"
         item.Text = "Post-Op"
-        result = item
-        Return result
+        Return item
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control104() As HtmlSelect
-        Dim result As HtmlSelect
         Dim sel As HtmlSelect = New HtmlSelect()
         CType(sel, IAttributeAccessor).SetAttribute("class", "clsCmbpresctype ClsEdit")
         sel.ID = "cmbType"
@@ -272,13 +241,11 @@ Partial Public Class emr_ipprescriptions_aspx
         parser.AddParsedSubObject(periOpItem)
         postOpItem = __BuildControl__control108()
         parser.AddParsedSubObject(postOpItem)
-        result = sel
-        Return result
+        Return sel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control103() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         CType(cell, IAttributeAccessor).SetAttribute("class", "tdType")
@@ -290,19 +257,16 @@ Partial Public Class emr_ipprescriptions_aspx
         typeSelect = __BuildControl__control104()
         parser.AddParsedSubObject(typeSelect)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                            "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control110() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         literal.SetStaticString(0, vbCrLf & "                                                <label class=""ClsNotEdit"" >")
         literal.SetStaticString(1, "</label>" & vbCrLf & "                                                ")
         AddHandler literal.DataBinding, AddressOf Me.__DataBind__control110
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control110(ByVal sender As Object, ByVal e As EventArgs)
@@ -314,15 +278,13 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control111() As HtmlInputText
-        Dim result As HtmlInputText
         Dim qtyInput As HtmlInputText = New HtmlInputText()
         CType(qtyInput, IAttributeAccessor).SetAttribute("type", "text")
         CType(qtyInput, IAttributeAccessor).SetAttribute("class", "ClsEdit")
         qtyInput.ID = "txtItemTotalQty"
         CType(qtyInput, IAttributeAccessor).SetAttribute("style", "width:80%;text-align:right;")
         AddHandler qtyInput.DataBinding, AddressOf Me.__DataBinding__control111
-        result = qtyInput
-        Return result
+        Return qtyInput
     End Function
 
     Public Sub __DataBinding__control111(ByVal sender As Object, ByVal e As EventArgs)
@@ -335,13 +297,11 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control112() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidGenericName"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control112
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control112(ByVal sender As Object, ByVal e As EventArgs)
@@ -353,13 +313,11 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control113() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidMedicineName"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control113
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control113(ByVal sender As Object, ByVal e As EventArgs)
@@ -371,13 +329,11 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control114() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidCatagory"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control114
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control114(ByVal sender As Object, ByVal e As EventArgs)
@@ -389,13 +345,11 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control115() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidStrength"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control115
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control115(ByVal sender As Object, ByVal e As EventArgs)
@@ -407,13 +361,11 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control116() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As HtmlInputHidden = New HtmlInputHidden()
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidDosage"
         AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control116
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control116(ByVal sender As Object, ByVal e As EventArgs)

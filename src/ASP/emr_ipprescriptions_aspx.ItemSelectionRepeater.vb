@@ -185,7 +185,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlrptItemSelection() As Repeater
-            Dim result As Repeater
             Dim ctrl As Repeater = New Repeater()
             ' The page field is assigned as soon as the control exists, so page code and the
             ' control tree refer to the same instance.
@@ -198,8 +197,7 @@ Namespace ASP
             ctrl.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control24))
             ctrl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control187))
             ctrl.ID = "rptItemSelection"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
 #End Region
@@ -208,7 +206,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnPrevsCheckvalidation() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hdnPrevsCheckvalidation = ctrl
             ctrl.TemplateControl = Me
@@ -217,13 +214,11 @@ Namespace ASP
             ' "0" is only the state on the first request. After that, the posted form value
             ' replaces it on each postback.
             ctrl.Value = "0"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidPending() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hidPending = ctrl
             ctrl.TemplateControl = Me
@@ -231,13 +226,11 @@ Namespace ASP
             ctrl.ID = "hidPending"
             ' Starts as "N". Once the form posts back, the submitted value replaces this default.
             ctrl.Value = "N"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidSave() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hidSave = ctrl
             ctrl.TemplateControl = Me
@@ -245,13 +238,11 @@ Namespace ASP
             ctrl.ID = "hidSave"
             ' Starts as "N". Once the form posts back, the submitted value replaces this default.
             ctrl.Value = "N"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidDefaultUOM() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hidDefaultUOM = ctrl
             ctrl.TemplateControl = Me
@@ -259,65 +250,55 @@ Namespace ASP
             ctrl.ID = "hidDefaultUOM"
             ' Starts as an explicitly empty value until something else sets it.
             ctrl.Value = ""
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidIsHideColumn() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hidIsHideColumn = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidIsHideColumn"
             ctrl.Value = ""
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidIsmandatColumns() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hidIsmandatColumns = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidIsmandatColumns"
             ctrl.Value = ""
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidSosPeriodHrs() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hidSosPeriodHrs = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidSosPeriodHrs"
             ctrl.Value = ""
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhidControllDrugHrs() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hidControllDrugHrs = ctrl
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidControllDrugHrs"
             ctrl.Value = ""
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnMaxVsnOrder() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hdnMaxVsnOrder = ctrl
             ctrl.TemplateControl = Me
@@ -325,13 +306,11 @@ Namespace ASP
             ctrl.ID = "hdnMaxVsnOrder"
             ' No initial value is set, so Value reads as an empty string until one is assigned or
             ' posted.
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnVsnOrderMulti() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hdnVsnOrderMulti = ctrl
             ctrl.TemplateControl = Me
@@ -339,13 +318,11 @@ Namespace ASP
             ctrl.ID = "hdnVsnOrderMulti"
             ' No initial value is set, so Value reads as an empty string until one is assigned or
             ' posted.
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlhdnOnceOnlyItem() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hdnOnceOnlyItem = ctrl
             ctrl.TemplateControl = Me
@@ -353,8 +330,7 @@ Namespace ASP
             ctrl.ID = "hdnOnceOnlyItem"
             ' No initial value is set, so Value reads as an empty string until one is assigned or
             ' posted.
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
 #End Region
@@ -373,7 +349,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control279() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
@@ -384,8 +359,7 @@ Namespace ASP
             ' The value is set only when DataBind reaches this row. On a postback that does not
             ' rebind the repeater, the field keeps whatever value the form posted back.
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control279
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control279(ByVal sender As Object, ByVal e As EventArgs)
@@ -404,14 +378,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control280() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidItemSlno"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control280
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control280(ByVal sender As Object, ByVal e As EventArgs)
@@ -426,14 +398,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control281() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnPeriodType"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control281
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control281(ByVal sender As Object, ByVal e As EventArgs)
@@ -447,14 +417,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control282() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnPeriodTypeDesc"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control282
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control282(ByVal sender As Object, ByVal e As EventArgs)
@@ -466,14 +434,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control283() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidcancelled"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control283
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control283(ByVal sender As Object, ByVal e As EventArgs)
@@ -487,14 +453,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control284() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidItemCode"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control284
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control284(ByVal sender As Object, ByVal e As EventArgs)
@@ -507,14 +471,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control285() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidMultiDosageDesc"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control285
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control285(ByVal sender As Object, ByVal e As EventArgs)
@@ -529,14 +491,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control286() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidMultiDosageCode"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control286
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control286(ByVal sender As Object, ByVal e As EventArgs)
@@ -550,7 +510,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control287() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             ' This literal holds two fixed strings and one data-bound slot. It renders as fixed
             ' string 0, then the bound value, then fixed string 1. The slot stays empty until the
             ' row is data-bound.
@@ -559,8 +518,7 @@ Namespace ASP
             ctrl.SetStaticString(0, vbCrLf & "                                                        ")
             ctrl.SetStaticString(1, vbCrLf & "                                                        ")
             AddHandler ctrl.DataBinding, AddressOf __DataBind__control287
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBind__control287(ByVal sender As Object, ByVal e As EventArgs)

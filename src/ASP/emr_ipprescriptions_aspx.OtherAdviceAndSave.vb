@@ -35,52 +35,42 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control467() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnPrevious"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control468() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnEventHistory"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control469() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnDischargeMed"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control470() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnOPPrescriptions"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control471() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnPostOP"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
@@ -99,20 +89,17 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlUpdatePanel2() As UpdatePanel
-            Dim result As UpdatePanel
             Dim panel As New UpdatePanel()
             UpdatePanel2 = panel
             panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control393))
             panel.ID = "UpdatePanel2"
             panel.UpdateMode = UpdatePanelUpdateMode.Conditional
             __BuildControl__control466(panel.Triggers)
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtOtherAdvices() As HtmlTextArea
-            Dim result As HtmlTextArea
             Dim textArea As New HtmlTextArea()
             txtOtherAdvices = textArea
             textArea.TemplateControl = Me
@@ -121,13 +108,11 @@ Namespace ASP
             CType(textArea, IAttributeAccessor).SetAttribute("maxlength", "3000")
             textArea.ID = "txtOtherAdvices"
             CType(textArea, IAttributeAccessor).SetAttribute("style", "width: 96%; height: 41px; max-height: 40px; max-width: 1200px;resize:none;")
-            result = textArea
-            Return result
+            Return textArea
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnOpotheradv() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim button As New HtmlInputButton()
             btnOpotheradv = button
             button.TemplateControl = Me
@@ -135,25 +120,21 @@ Namespace ASP
             button.ID = "btnOpotheradv"
             CType(button, IAttributeAccessor).SetAttribute("class", "NewButton")
             button.Value = "Previous Other Advices"
-            result = button
-            Return result
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhidotheradvice() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidotheradvice = hidden
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hidotheradvice"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnShowPrint() As HtmlButton
-            Dim result As HtmlButton
             Dim button As New HtmlButton()
             btnShowPrint = button
             button.TemplateControl = Me
@@ -163,8 +144,7 @@ Namespace ASP
             button.Disabled = True
             Dim parser As IParserAccessor = CType(button, IParserAccessor)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        <img src=""../Img/print.png"" />Print Prescription [Alt+P]"))
-            result = button
-            Return result
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
@@ -175,7 +155,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control475() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim literal As New DataBoundLiteralControl(4, 3)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                                <tr class=""TableData"" style=""cursor: auto;"">" & vbCrLf & "                                                    <td style=""text-align: left;"">" & vbCrLf & "                                                        ")
@@ -183,8 +162,7 @@ Namespace ASP
             literal.SetStaticString(2, vbCrLf & "                                                    </td>" & vbCrLf & "                                                    <td>" & vbCrLf & "                                                        <div style=""width: 100%; text-align: left; white-space: pre-line;"">" & vbCrLf & "                                                            ")
             literal.SetStaticString(3, vbCrLf & "                                                        </div>" & vbCrLf & "                                                    </td>" & vbCrLf & "                                                    <td>" & vbCrLf & "                                                        ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control475
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control475(ByVal sender As Object, ByVal e As EventArgs)
@@ -198,26 +176,22 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control476() As CheckBox
-            Dim result As CheckBox
             Dim checkBox As New CheckBox()
             checkBox.TemplateControl = Me
             checkBox.ApplyStyleSheetSkin(Me)
             checkBox.ID = "chkSelect"
             CType(checkBox, IAttributeAccessor).SetAttribute("Style", "display: none;")
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control477() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hidOtherIPAdvice"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control477
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control477(ByVal sender As Object, ByVal e As EventArgs)
@@ -250,7 +224,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlrptIPOtherAdvice() As Repeater
-            Dim result As Repeater
             Dim repeater As New Repeater()
             rptIPOtherAdvice = repeater
             repeater.TemplateControl = Me
@@ -258,13 +231,11 @@ Namespace ASP
             repeater.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control474))
             repeater.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control478))
             repeater.ID = "rptIPOtherAdvice"
-            result = repeater
-            Return result
+            Return repeater
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControllblIpNoAdvice() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim label As New HtmlGenericControl("label")
             lblIpNoAdvice = label
             label.TemplateControl = Me
@@ -272,13 +243,11 @@ Namespace ASP
             CType(label, IAttributeAccessor).SetAttribute("style", "color: red; font-size: 17px;")
             Dim parser As IParserAccessor = CType(label, IParserAccessor)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControllblOPNoAdvice() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim label As New HtmlGenericControl("label")
             lblOPNoAdvice = label
             label.TemplateControl = Me
@@ -286,50 +255,42 @@ Namespace ASP
             CType(label, IAttributeAccessor).SetAttribute("style", "color: red; font-size: 17px;")
             Dim parser As IParserAccessor = CType(label, IParserAccessor)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                      "))
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControllblOPdate() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim label As New HtmlGenericControl("label")
             lblOPdate = label
             label.TemplateControl = Me
             label.ID = "lblOPdate"
             Dim parser As IParserAccessor = CType(label, IParserAccessor)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-            result = label
-            Return result
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControllblOpAdvice() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim div As New HtmlGenericControl("div")
             lblOpAdvice = div
             div.TemplateControl = Me
             div.ID = "lblOpAdvice"
             CType(div, IAttributeAccessor).SetAttribute("style", "white-space: pre-wrap;cursor:pointer;")
-            result = div
-            Return result
+            Return div
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlchkOPSelect() As CheckBox
-            Dim result As CheckBox
             Dim checkBox As New CheckBox()
             chkOPSelect = checkBox
             checkBox.TemplateControl = Me
             checkBox.ApplyStyleSheetSkin(Me)
             checkBox.ID = "chkOPSelect"
-            result = checkBox
-            Return result
+            Return checkBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnrptOtherAdvice() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim button As New HtmlInputButton()
             btnrptOtherAdvice = button
             button.TemplateControl = Me
@@ -338,13 +299,11 @@ Namespace ASP
             button.Value = "Repeat Advices"
             button.ID = "btnrptOtherAdvice"
             CType(button, IAttributeAccessor).SetAttribute("style", "display: none;")
-            result = button
-            Return result
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtnOtherClose() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim button As New HtmlInputButton()
             btnOtherClose = button
             button.TemplateControl = Me
@@ -353,8 +312,7 @@ Namespace ASP
             button.Value = "Close"
             button.ID = "btnOtherClose"
             CType(button, IAttributeAccessor).SetAttribute("style", "margin-right: 23px;width: 85px;")
-            result = button
-            Return result
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
@@ -408,19 +366,16 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlUpdatepanelother() As UpdatePanel
-            Dim result As UpdatePanel
             Dim panel As New UpdatePanel()
             Updatepanelother = panel
             panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control472))
             panel.ID = "Updatepanelother"
             panel.UpdateMode = UpdatePanelUpdateMode.Conditional
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlDivBottomSave() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim div As New HtmlGenericControl("div")
             DivBottomSave = div
             div.ID = "DivBottomSave"
@@ -432,35 +387,29 @@ Namespace ASP
             otherPanel = __BuildControlUpdatepanelother()
             parser.AddParsedSubObject(otherPanel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
-            result = div
-            Return result
+            Return div
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnOpnKey() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hdnOpnKey = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnOpnKey"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhidgeneric() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidgeneric = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hidgeneric"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtPreview() As Button
-            Dim result As Button
             Dim button As New Button()
             btPreview = button
             button.ApplyStyleSheetSkin(Me)
@@ -469,13 +418,11 @@ Namespace ASP
             button.Text = "Preview"
             CType(button, IAttributeAccessor).SetAttribute("Style", "width: 75px;height:30px;")
             button.UseSubmitBehavior = False
-            result = button
-            Return result
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlbtSave() As Button
-            Dim result As Button
             Dim button As New Button()
             btSave = button
             button.ApplyStyleSheetSkin(Me)
@@ -484,74 +431,61 @@ Namespace ASP
             button.Text = "Save [Alt+S]"
             CType(button, IAttributeAccessor).SetAttribute("style", "height:30px;")
             button.UseSubmitBehavior = False
-            result = button
-            Return result
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnAutoPrescSelection() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hdnAutoPrescSelection = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnAutoPrescSelection"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnAutoCalculation() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hdnAutoCalculation = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnAutoCalculation"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnDrugMarkWithouttime() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hdnDrugMarkWithouttime = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnDrugMarkWithouttime"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnFilterOption() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hdnFilterOption = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnFilterOption"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnOnceOnly() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hdnOnceOnly = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnOnceOnly"
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhdnCVSlno() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hdnCVSlno = hidden
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hdnCVSlno"
-            result = hidden
-            Return result
+            Return hidden
         End Function
     End Class
 End Namespace

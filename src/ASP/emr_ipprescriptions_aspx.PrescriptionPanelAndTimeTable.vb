@@ -323,8 +323,7 @@ Namespace ASP
         Public Sub __DataBinding__control338(sender As Object, e As EventArgs)
             Dim hidden As HtmlInputHidden = DirectCast(sender, HtmlInputHidden)
             Dim container As RepeaterItem = DirectCast(hidden.BindingContainer, RepeaterItem)
-            Dim dataItem As Object = container.DataItem
-            hidden.Value = Convert.ToString(dataItem("ItemCode"), CultureInfo.CurrentCulture)
+            hidden.Value = Convert.ToString(container.DataItem("ItemCode"), CultureInfo.CurrentCulture)
         End Sub
 
         <DebuggerNonUserCode()>
@@ -341,8 +340,7 @@ Namespace ASP
         Public Sub __DataBinding__control339(sender As Object, e As EventArgs)
             Dim textBox As HtmlInputText = DirectCast(sender, HtmlInputText)
             Dim container As RepeaterItem = DirectCast(textBox.BindingContainer, RepeaterItem)
-            Dim dataItem As Object = container.DataItem
-            textBox.Value = Convert.ToString(dataItem("FreqTime"), CultureInfo.CurrentCulture)
+            textBox.Value = Convert.ToString(container.DataItem("FreqTime"), CultureInfo.CurrentCulture)
         End Sub
 
         <DebuggerNonUserCode()>

@@ -4,13 +4,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control431() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidPeriodDesc"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control431
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control431(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -22,13 +20,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control432() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidTotalQty"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control432
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control432(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -40,13 +36,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control433() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidBilled"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control433
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control433(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -58,13 +52,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control434() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidGenericCode"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control434
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control434(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -76,13 +68,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control435() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidItemCode"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control435
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control435(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -94,13 +84,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control436() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidFrequencyCode"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control436
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control436(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -112,13 +100,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control437() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidRouteCode"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control437
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control437(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -130,13 +116,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control438() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidMrp"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control438
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control438(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -148,13 +132,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control439() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidExternalMedicine"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control439
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control439(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -166,13 +148,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control440() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidTime"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control440
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control440(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -184,13 +164,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control441() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidStatus"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control441
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control441(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -202,13 +180,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control442() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidFreqMCode"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control442
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control442(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -220,13 +196,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control443() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "txtPrescDate"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control443
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control443(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -238,13 +212,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control444() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidMarkSchedule"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control444
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control444(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -256,13 +228,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control445() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidOnceOnlyDrug"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control445
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control445(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -274,13 +244,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control446() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidprevfavourite"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control446
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control446(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -292,13 +260,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control447() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidIsConsumable"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control447
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control447(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -310,13 +276,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control448() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidprevCatgAlias"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control448
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control448(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -328,13 +292,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control449() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidFreqAutoTime"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control449
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control449(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -346,13 +308,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control450() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidFreqChangeqty"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control450
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control450(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -364,13 +324,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control451() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidItemControlledDrug"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control451
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control451(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -382,13 +340,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control452() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidintmedstatus"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control452
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control452(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -400,13 +356,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control453() As System.Web.UI.HtmlControls.HtmlInputHidden
-            Dim buildResult As System.Web.UI.HtmlControls.HtmlInputHidden
             Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
             CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnItemStatus"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control453
-            buildResult = ctrl
-            Return buildResult
+            Return ctrl
         End Function
 
     End Class

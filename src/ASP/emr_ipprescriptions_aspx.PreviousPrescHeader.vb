@@ -10,7 +10,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnDischargeMed() As HtmlButton
-        Dim result As HtmlButton
         Dim button As HtmlButton = New HtmlButton()
         btnDischargeMed = button
         DirectCast(button, IAttributeAccessor).SetAttribute("type", "button")
@@ -20,13 +19,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "font-weight: 100; margin-top: 2px; line-height: 11px; margin-right: 3px;width: 14%; white-space: nowrap;text-overflow: ellipsis;overflow: hidden;")
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        Discharge Medicines"))
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnPostOP() As HtmlButton
-        Dim result As HtmlButton
         Dim button As HtmlButton = New HtmlButton()
         btnPostOP = button
         DirectCast(button, IAttributeAccessor).SetAttribute("type", "button")
@@ -36,13 +33,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "font-weight: 100; margin-top: 2px; line-height: 11px; margin-right: 3px;width: 14%; white-space: nowrap;text-overflow: ellipsis;overflow: hidden;")
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        Post-OP Medicines"))
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnEventHistory() As HtmlButton
-        Dim result As HtmlButton
         Dim button As HtmlButton = New HtmlButton()
         btnEventHistory = button
         DirectCast(button, IAttributeAccessor).SetAttribute("type", "button")
@@ -52,13 +47,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "font-weight: 100; margin-top: 2px; line-height: 11px; margin-right: 3px;width: 10%; white-space: nowrap;text-overflow: ellipsis;overflow: hidden;")
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        Event History"))
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnPrevious() As HtmlButton
-        Dim result As HtmlButton
         Dim button As HtmlButton = New HtmlButton()
         btnPrevious = button
         DirectCast(button, IAttributeAccessor).SetAttribute("type", "button")
@@ -68,13 +61,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "font-weight: 100; margin-top: 2px; line-height: 11px; margin-right: 3px;width: 15%; white-space: nowrap;text-overflow: ellipsis;overflow: hidden;")
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        Previous Prescriptions"))
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnRepeatSelected() As HtmlButton
-        Dim result As HtmlButton
         Dim button As HtmlButton = New HtmlButton()
         btnRepeatSelected = button
         DirectCast(button, IAttributeAccessor).SetAttribute("type", "button")
@@ -84,13 +75,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "width:12%;white-space:nowrap;font-weight: 100; margin-top: 2px; line-height: 11px; margin-right: 3px;text-overflow: ellipsis;overflow: hidden;")
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        Repeat Selected"))
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnRepeatAll() As HtmlButton
-        Dim result As HtmlButton
         Dim button As HtmlButton = New HtmlButton()
         btnRepeatAll = button
         DirectCast(button, IAttributeAccessor).SetAttribute("type", "button")
@@ -100,13 +89,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(button, IAttributeAccessor).SetAttribute("style", "font-weight: 100; margin-top: 2px; line-height: 11px; margin-right: 3px;text-overflow: ellipsis;overflow: hidden;")
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        Repeat All"))
-        result = button
-        Return result
+        Return button
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control395() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("th")
         cell.TemplateControl = Me
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "width: 6%")
@@ -115,13 +102,11 @@ Partial Public Class emr_ipprescriptions_aspx
         cell.NoWrap = True
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl("Strength" & vbCrLf & "                                                "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control396() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("th")
         cell.TemplateControl = Me
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "width: 6%")
@@ -130,13 +115,11 @@ Partial Public Class emr_ipprescriptions_aspx
         cell.ID = "hdrprevDosage"
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl("<label class=""lblDosageHead"">Dosage</label>" & vbCrLf & "                                                "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control397() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("th")
         cell.TemplateControl = Me
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "width: 6%")
@@ -145,13 +128,11 @@ Partial Public Class emr_ipprescriptions_aspx
         cell.ID = "hdrprevUOM"
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl("<label class=""lblUOMHead"">UOM</label>" & vbCrLf & "                                                "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control398() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("th")
         cell.TemplateControl = Me
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "width: 5%")
@@ -161,13 +142,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "clsContinuePresc")
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl("Period" & vbCrLf & "                                                "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control399() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("th")
         cell.TemplateControl = Me
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "width: 5%")
@@ -177,13 +156,11 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(cell, IAttributeAccessor).SetAttribute("class", "clsContinuePresc")
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl("Total Qty" & vbCrLf & "                                                "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control400() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("th")
         cell.TemplateControl = Me
         DirectCast(cell, IAttributeAccessor).SetAttribute("style", "width: 5%")
@@ -193,8 +170,7 @@ Partial Public Class emr_ipprescriptions_aspx
         DirectCast(cell, IAttributeAccessor).SetAttribute("title", "First Dose Time")
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(New LiteralControl("Time" & vbCrLf & "                                                "))
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
@@ -224,7 +200,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control402() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(6, 5)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                        <tr ")
@@ -234,8 +209,7 @@ Partial Public Class emr_ipprescriptions_aspx
         literal.SetStaticString(4, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td   >")
         literal.SetStaticString(5, "</td>" & vbCrLf & "                                            <td id=""tdVisitDate"">" & vbCrLf & "                                                ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control402
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control402(ByVal sender As Object, ByVal e As EventArgs)
@@ -251,15 +225,13 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control404() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(4, 3)
         literal.SetStaticString(0, vbCrLf & "                                                ")
         literal.SetStaticString(1, " <img id=""imgstatus"" alt="""" src=""../img/Stop_Hand_Octagon.png"" title=""Discontinued on  ")
         literal.SetStaticString(2, """  ")
         literal.SetStaticString(3, " />")
         AddHandler literal.DataBinding, AddressOf __DataBind__control404
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control404(ByVal sender As Object, ByVal e As EventArgs)
@@ -273,20 +245,17 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control403() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim label As HtmlGenericControl = New HtmlGenericControl("label")
         label.TemplateControl = Me
         label.ID = "lblMedicine"
         Dim literal As DataBoundLiteralControl = __BuildControl__control404()
         Dim parser As IParserAccessor = label
         parser.AddParsedSubObject(literal)
-        result = label
-        Return result
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control405() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(4, 3)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                                <label class=""lblIPdiscont"" style=""word-break: break-word;white-space: normal;color:#ab4f4f;"">" & vbCrLf & "                                                    ")
@@ -294,8 +263,7 @@ Partial Public Class emr_ipprescriptions_aspx
         literal.SetStaticString(2, " " & vbCrLf & "                                                    ")
         literal.SetStaticString(3, " " & vbCrLf & "                                                </label>" & vbCrLf & "                                                " & vbCrLf & "                                            </td>" & vbCrLf & "                                            ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control405
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control405(ByVal sender As Object, ByVal e As EventArgs)
@@ -309,13 +277,11 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control407() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         literal.SetStaticString(0, vbCrLf & "                                                ")
         literal.SetStaticString(1, vbCrLf & "                                            ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control407
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control407(ByVal sender As Object, ByVal e As EventArgs)
@@ -327,7 +293,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control406() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.Align = "center"
@@ -335,19 +300,16 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim literal As DataBoundLiteralControl = __BuildControl__control407()
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(literal)
-        result = cell
-        Return result
+        Return cell
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control409() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
         literal.SetStaticString(0, vbCrLf & "                                                ")
         literal.SetStaticString(1, vbCrLf & "                                            ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control409
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control409(ByVal sender As Object, ByVal e As EventArgs)
@@ -359,7 +321,6 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control408() As HtmlTableCell
-        Dim result As HtmlTableCell
         Dim cell As HtmlTableCell = New HtmlTableCell("td")
         cell.TemplateControl = Me
         cell.NoWrap = True
@@ -368,8 +329,7 @@ Partial Public Class emr_ipprescriptions_aspx
         Dim literal As DataBoundLiteralControl = __BuildControl__control409()
         Dim parser As IParserAccessor = cell
         parser.AddParsedSubObject(literal)
-        result = cell
-        Return result
+        Return cell
     End Function
 End Class
 End Namespace

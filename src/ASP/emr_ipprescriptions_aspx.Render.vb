@@ -135,8 +135,7 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode>
         Public Overrides Function GetTypeHashCode() As Integer
-            Dim hashCode As Integer = 519505850
-            Return hashCode
+            Return 519505850
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode>
