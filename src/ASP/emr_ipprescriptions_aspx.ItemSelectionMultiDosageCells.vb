@@ -295,13 +295,13 @@ Partial Public Class emr_ipprescriptions_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control68() As Repeater
-        Dim savedFreqRepeater As Repeater = New Repeater()
-        savedFreqRepeater.TemplateControl = Me
-        savedFreqRepeater.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control69))
-        savedFreqRepeater.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control71))
-        savedFreqRepeater.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control85))
-        savedFreqRepeater.ID = "rptSavedMultiFreq"
-        Return savedFreqRepeater
+        Dim savedMultiFreqRepeater As Repeater = New Repeater()
+        savedMultiFreqRepeater.TemplateControl = Me
+        savedMultiFreqRepeater.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control69))
+        savedMultiFreqRepeater.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control71))
+        savedMultiFreqRepeater.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control85))
+        savedMultiFreqRepeater.ID = "rptSavedMultiFreq"
+        Return savedMultiFreqRepeater
     End Function
 
     <DebuggerNonUserCode()>

@@ -335,7 +335,7 @@ Namespace ASP
 
 #End Region
 
-#Region "Item template controls"
+#Region "rptTaperedFreq header and item template controls"
 
         ''' <summary>
         ''' This template body is one static block taken from the string resource. It contains no

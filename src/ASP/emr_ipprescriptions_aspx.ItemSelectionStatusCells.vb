@@ -34,7 +34,7 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidDoCode"
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control161)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control161
 
         __BuildControl__control161 = ctrl
     End Function
@@ -86,7 +86,7 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidDrslno"
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control163)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control163
 
         __BuildControl__control163 = ctrl
     End Function
@@ -120,7 +120,7 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidActMedRptReason"
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control164)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control164
 
         __BuildControl__control164 = ctrl
     End Function
@@ -154,7 +154,7 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidBillQty"
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control165)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control165
 
         __BuildControl__control165 = ctrl
     End Function
@@ -188,7 +188,7 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hidScheme"
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control166)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control166
 
         __BuildControl__control166 = ctrl
     End Function
@@ -222,7 +222,7 @@ Partial Public Class emr_ipprescriptions_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
 
         ctrl.ID = "hdnPrescDr"
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control167)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control167
 
         __BuildControl__control167 = ctrl
     End Function
@@ -272,12 +272,9 @@ Partial Public Class emr_ipprescriptions_aspx
 
         __ctrl.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 
-        'CDS Starts
-        Dim __lblCDS As System.Web.UI.HtmlControls.HtmlInputHidden
-        __lblCDS = __BuildControl__control112
-        __ctrl.AddParsedSubObject(__lblCDS)
-
-        'CDS Ends
+        Dim genericNameHidden As System.Web.UI.HtmlControls.HtmlInputHidden
+        genericNameHidden = __BuildControl__control112
+        __ctrl.AddParsedSubObject(genericNameHidden)
 
         __ctrl.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "))
 
@@ -676,7 +673,7 @@ Partial Public Class emr_ipprescriptions_aspx
 
         ctrl.ID = "chkMark"
         ctrl.Disabled = True
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control171)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control171
 
         __BuildControl__control171 = ctrl
     End Function
@@ -742,7 +739,7 @@ Partial Public Class emr_ipprescriptions_aspx
 
         ctrl.ID = "chkonetime"
         ctrl.Disabled = True
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control173)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control173
 
         __BuildControl__control173 = ctrl
     End Function
@@ -829,7 +826,7 @@ Partial Public Class emr_ipprescriptions_aspx
         ctrl.ImageUrl = "../Img/Edit.png"
         ctrl.ToolTip = "Edit Row"
         ctrl.CommandName = "EditRow"
-        AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control175)
+        AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control175
 
         __BuildControl__control175 = ctrl
     End Function
