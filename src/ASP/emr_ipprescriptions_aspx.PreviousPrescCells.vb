@@ -156,8 +156,8 @@ Namespace ASP
         Private Function __BuildControl__control418() As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
-            ' A field with this ID also exists outside the repeater. The RepeaterItem naming
-            ' container keeps each row's copy from clashing with it.
+            ' A field with this ID also sits in each row of rptItemSelection. The RepeaterItem naming
+            ' containers keep the copies from clashing.
             hidden.ID = "hidMedicineName"
             AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control418
             Return hidden
@@ -256,8 +256,8 @@ Namespace ASP
         Private Function __BuildControl__control424() As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
-            ' A page-level field also uses this ID, and the per-row naming container keeps the two
-            ' apart.
+            ' A field in each row of rptItemSelection also uses this ID, and the per-row naming
+            ' containers keep them apart.
             hidden.ID = "hdnMultipleFreq"
             AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control424
             Return hidden
