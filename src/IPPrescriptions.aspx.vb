@@ -62,6 +62,11 @@ Partial Class EMR_IPPrescriptions
         Return Data.Tables(table).AsEnumerable().Where(Function(r) r("Pt_no").ToString() = PtNo AndAlso r("IpNo").ToString() = IpNo)
     End Function
 
+    ' The rows of a table for one item of this admission, by its ItemCode.
+    Private Function ItemRows(ByVal table As String, ByVal itemCode As String) As IEnumerable(Of DataRow)
+        Return Rows(table).Where(Function(r) r("ItemCode").ToString() = itemCode)
+    End Function
+
     ' A new row of a table for the patient and the admission of the query, not yet added.
     Private Function NewRow(ByVal table As String) As DataRow
         Dim row = Data.Tables(table).NewRow()
@@ -168,7 +173,7 @@ Partial Class EMR_IPPrescriptions
         If e.Item.DataItem Is Nothing Then Return
         Dim itemCode As String = e.Item.DataItem("ItemCode").ToString()
         For Each table In {"SavedFreq", "SavedMultiFreq"}
-            Bind(CType(e.Item.FindControl("rpt" & table), Repeater), table, Rows(table).Where(Function(r) r("ItemCode").ToString() = itemCode))
+            Bind(CType(e.Item.FindControl("rpt" & table), Repeater), table, ItemRows(table, itemCode))
         Next
         CType(e.Item.FindControl("lblStatus"), Label).Text = StatusText(e.Item.DataItem("Status"))
     End Sub
@@ -253,7 +258,7 @@ Partial Class EMR_IPPrescriptions
         Select Case e.CommandName
             Case "AddRemoveFavourite"
                 Dim parts = e.CommandArgument.ToString().Split(";"c)
-                For Each item In Rows("ItemSelection").Where(Function(r) r("ItemCode").ToString() = parts(0))
+                For Each item In ItemRows("ItemSelection", parts(0))
                     item("Favourite") = If(parts(1) = "Y", "N", "Y")
                 Next
             Case "EditRow", "ItemEdit"
@@ -271,9 +276,9 @@ Partial Class EMR_IPPrescriptions
             Case "DeleteRow"
                 Dim itemCode = row("ItemCode").ToString()
                 row.Table.Rows.Remove(row)
-                If Not Rows("ItemSelection").Any(Function(r) r("ItemCode").ToString() = itemCode) Then
+                If Not ItemRows("ItemSelection", itemCode).Any() Then
                     For Each table In {"SavedFreq", "SavedMultiFreq"}
-                        For Each freq In Rows(table).Where(Function(r) r("ItemCode").ToString() = itemCode).ToList()
+                        For Each freq In ItemRows(table, itemCode).ToList()
                             freq.Table.Rows.Remove(freq)
                         Next
                     Next
@@ -401,11 +406,11 @@ Partial Class EMR_IPPrescriptions
     End Sub
 
     Private Sub BindTapered(ByVal itemCode As String)
-        Bind(rptTaperedFreq, "TaperedFreq", Rows("TaperedFreq").Where(Function(r) r("ItemCode").ToString() = itemCode))
+        Bind(rptTaperedFreq, "TaperedFreq", ItemRows("TaperedFreq", itemCode))
     End Sub
 
     Private Sub BindDosageSettings(ByVal itemCode As String)
-        Bind(rptDosageSetting, "DosageSetting", Rows("DosageSetting").Where(Function(r) r("ItemCode").ToString() = itemCode))
+        Bind(rptDosageSetting, "DosageSetting", ItemRows("DosageSetting", itemCode))
     End Sub
 
     ' The tapered dose steps: the times of a step's frequency, removing a step, adding the footer's step.
@@ -428,7 +433,7 @@ Partial Class EMR_IPPrescriptions
                 Dim row = NewRow("TaperedFreq")
                 row("ItemSlno") = NextItemSlno("TaperedFreq")
                 row("ItemCode") = itemCode
-                row("Vsn_Order") = Rows("TaperedFreq").Count(Function(r) r("ItemCode").ToString() = itemCode) + 1
+                row("Vsn_Order") = ItemRows("TaperedFreq", itemCode).Count() + 1
                 row("Dose") = Field(e.Item, "txtFooterDose")
                 row("FreqCode") = Field(e.Item, "hidFooterfreqcode")
                 row("MutiDosage") = row("FreqCode")
